@@ -1,0 +1,75 @@
+Imports System.Data.OleDb
+Imports System.Data.Common
+Imports System.Data.SqlClient
+
+
+Public Class Form1
+
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Employees load only through Button1.
+        Me.Détails_commandes_completsTableAdapter.Fill(Me.COMPTOIRDataSet2.Détails_commandes_complets)
+
+    End Sub
+   
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+
+        loadData()
+
+    End Sub
+
+    Private Sub loadData()
+        ' ClearBeforeFill is set, so reloading drops edits not yet saved.
+        Me.EmployésTableAdapter.Fill(Me.COMPTOIRDataSet.Employés)
+
+
+        ' Designer columns stay, so their DataPropertyName values must match the Employés column
+        ' names.
+        Me.DataGridView1.DataSource = Me.COMPTOIRDataSet.Employés
+
+
+    End Sub
+
+
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        ' Writes only rows changed since the last Fill or Update, by row state.
+        Me.EmployésTableAdapter.Update(Me.COMPTOIRDataSet.Employés)
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        'Suppression de la ligne sélectionné du DataGridView 
+        DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+        'Création de la variable d'instance de type de la table DataTable 
+        Dim table As COMPTOIRDataSet.EmployésDataTable
+        'Récupération de la Table Employé 
+        table = Me.COMPTOIRDataSet.Employés
+        'Supprimer l'élèment(ligne) d'index 0 de la table Employé 
+  
+        table.Rows(0).Delete()
+        'Supprimer l'élèment(ligne) de l'index correspondant à votre choix
+
+        table.Rows(DataGridView1.CurrentRow.Index).Delete()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' The new first name stays in memory until Button2 saves it.
+    ''' </summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        'Création de la variable d'instance de type de la table DataTable 
+        Dim table As COMPTOIRDataSet.EmployésDataTable
+        'Récupération de la Table Employé 
+        table = Me.COMPTOIRDataSet.Employés
+
+        'Modification du Prenom dans la ligne sélectionné du DataGridView 
+
+        table.Rows(DataGridView1.CurrentRow.Index)("Prénom") = "Ben"
+
+    End Sub
+End Class
