@@ -115,4 +115,8 @@ Public Class Form1
         g.DrawString("(80,80)", myfont, b, 40, 70)
 
     End Sub
+
+    Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
+        End
+    End Sub
 End Class
