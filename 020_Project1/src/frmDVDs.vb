@@ -30,8 +30,8 @@ Friend Class frmDVDs
 		
 		txtSearch.Text = ""
 		lstDVDs.Items.Clear()
-		' Hide keeps the form alive, so DefInstance returns it next time.
-		frmDVDs.DefInstance.Hide()
+		' Closes the window that frmVintage showed.
+		Me.Close()
 	End Sub
 	
 	

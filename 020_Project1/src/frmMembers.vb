@@ -26,8 +26,51 @@ Friend Class frmMembers
 	
 	Private Sub cmdBack_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnBack.Click
 		'Back button goes back to main vintage menu form
-		frmMembers.DefInstance.Hide()
-		frmVintage.DefInstance.Show()
+		Me.Close()
+	End Sub
+	
+	Private Sub btnSearch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnSearch.Click
+		'Lists the members whose name holds the search text, whatever its case
+		Dim intFound As Short
+		Dim i As Short
+		
+		lstMembers.Items.Clear()
+		For i = 0 To intNumMembers - 1
+			If InStr(UCase(strMembers(i)), UCase(txtSearch.Text)) > 0 Then
+				intFound = intFound + 1
+				lstMembers.Items.Add(strMembers(i))
+			End If
+		Next 
+		
+		If intFound = 0 Then
+			MsgBox("No matching members found! Try again.")
+		End If
+	End Sub
+	
+	Private Sub lstMembers_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstMembers.SelectedIndexChanged
+		'The chosen member's late fee goes to the counter that opened this form
+		Dim i As Short
+		
+		For i = 0 To intNumMembers - 1
+			If lstMembers.Text = strMembers(i) Then
+				CType(Owner, frmVintage).txtLateFees.Text = Format(decLateFees(i), "currency")
+				Exit For
+			End If
+		Next 
+	End Sub
+	
+	Private Sub btnAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnAdd.Click
+		'frmDialog asks for the name and phone number; a new member owes no late fee
+		Dim objDialog As New frmDialog
+		
+		If objDialog.ShowDialog() = DialogResult.OK Then
+			ReDim Preserve strMembers(intNumMembers)
+			ReDim Preserve strPhoneNumbers(intNumMembers)
+			ReDim Preserve decLateFees(intNumMembers)
+			strMembers(intNumMembers) = objDialog.txtNameInput.Text
+			strPhoneNumbers(intNumMembers) = objDialog.txtPhNumInput.Text
+			intNumMembers = intNumMembers + 1
+		End If
 	End Sub
 	
 	Private Sub frmMembers_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

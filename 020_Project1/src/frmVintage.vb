@@ -97,7 +97,7 @@ Friend Class frmVintage
     Private Sub btnCheck_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCheck.Click
         Dim objForm As New frmMembers
 
-        objForm.Show()
+        objForm.Show(Me)
         objForm.txtSearch.Focus()
     End Sub
 
