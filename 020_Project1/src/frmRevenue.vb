@@ -114,5 +114,6 @@ Dim decRevenue (2, 3) As Decimal
 				Input(10, decRevenue(intProduct, intRegion))
 			Next intRegion
 		Next intProduct
+		FileClose(10)
 	End Sub
 End Class
