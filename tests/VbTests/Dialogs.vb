@@ -89,4 +89,14 @@ Friend Module Dialogs
         Return n
     End Function
 
+    ''' <summary>Runs SQL on a SQLite database file of the current folder; returns the first value.</summary>
+    Function Sql(file As String, text As String) As Object
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(text, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
 End Module
