@@ -696,7 +696,7 @@ namespace DessinerGraphiques2
 		[STAThread()]
 		public static void Main()
 		{
-            Application.Run(DessinerGraphiques2.My.MyProject.Forms.Form1);
+            Application.Run(new Form1());
         }
 
 		string[] mois = new string[12];
@@ -1326,8 +1326,7 @@ namespace DessinerGraphiques2
 		{
 
 			//Lancer Excel
-			Excel.Application Excel_ = (Excel.Application)Activator.CreateInstance(Type.GetTypeFromCLSID(
-                    new Guid("00024500-0000-0000-C000-000000000046")));
+			Excel.Application Excel_;
 			// This second creation replaces the instance from the first line, and that first
 			// instance is never used.
 			Excel_ = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
@@ -1471,8 +1470,7 @@ namespace DessinerGraphiques2
 		private void Button13_Click(System.Object sender, System.EventArgs e)
 		{
 			//Activer Word
-			Microsoft.Office.Interop.Word.Application wrd = (Microsoft.Office.Interop.Word.Application)Activator.CreateInstance(Type.GetTypeFromCLSID(
-                new Guid("000209FF-0000-0000-C000-000000000046")));
+			Microsoft.Office.Interop.Word.Application wrd;
 			// As with Excel, the instance from the previous line is replaced by this one.
 			wrd = (Microsoft.Office.Interop.Word.Application)Interaction.CreateObject("Word.Application", "");
 
