@@ -252,7 +252,7 @@ Partial Public Class Form1
         Me.TabControl1.Location = New System.Drawing.Point(8, 8)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(624, 432)
+        Me.TabControl1.Size = New System.Drawing.Size(864, 432)
         Me.TabControl1.TabIndex = 0
         '
         'TabPage1
@@ -1689,7 +1689,7 @@ Partial Public Class Form1
         Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Facteur_de_correction", System.Data.OleDb.OleDbType.Numeric, 0, "Facteur de correction"))
         Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Hauteur", System.Data.OleDb.OleDbType.[Integer], 0, "Hauteur"))
         Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur"))
-        Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de tiroirs"))
+        Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de tiroirs"))
         Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_du_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro du meuble"))
         Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur"))
         '
@@ -1700,7 +1700,7 @@ Partial Public Class Form1
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Facteur_de_correction", System.Data.OleDb.OleDbType.Numeric, 0, "Facteur de correction"))
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Hauteur", System.Data.OleDb.OleDbType.[Integer], 0, "Hauteur"))
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur"))
-        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de tiroirs"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de tiroirs"))
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_du_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro du meuble"))
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur"))
         Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Numéro_du_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Numéro du meuble", System.Data.DataRowVersion.Original, Nothing))
@@ -1738,9 +1738,9 @@ Partial Public Class Form1
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur"))
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur_de_la_porte", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur de la porte"))
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur_des_tablettes", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur des tablettes"))
-        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_portes", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de portes"))
-        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_surfaces_finies", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de surfaces finies"))
-        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de tiroirs"))
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_portes", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de portes"))
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_surfaces_finies", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de surfaces finies"))
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de tiroirs"))
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_du_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro du meuble"))
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur"))
         Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur_des_tablettes", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur des tablettes"))
@@ -1755,9 +1755,9 @@ Partial Public Class Form1
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur"))
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur_de_la_porte", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur de la porte"))
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Longueur_des_tablettes", System.Data.OleDb.OleDbType.[Integer], 0, "Longueur des tablettes"))
-        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_portes", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de portes"))
-        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_surfaces_finies", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de surfaces finies"))
-        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.SmallInt, 0, "Nombre de tiroirs"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_portes", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de portes"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_surfaces_finies", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de surfaces finies"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Nombre_de_tiroirs", System.Data.OleDb.OleDbType.[Integer], 0, "Nombre de tiroirs"))
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_du_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro du meuble"))
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur"))
         Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Profondeur_des_tablettes", System.Data.OleDb.OleDbType.[Integer], 0, "Profondeur des tablettes"))
@@ -1940,10 +1940,10 @@ Partial Public Class Form1
         Me.OleDbInsertCommand7.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_de_lot", System.Data.OleDb.OleDbType.[Integer], 0, "Numéro de lot"))
         Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_de_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro de meuble"))
-        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 1"))
-        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 2"))
-        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 3"))
-        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 4"))
+        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 1"))
+        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 2"))
+        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 3"))
+        Me.OleDbInsertCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 4"))
         '
         'OleDbUpdateCommand7
         '
@@ -1951,10 +1951,10 @@ Partial Public Class Form1
         Me.OleDbUpdateCommand7.Connection = Me.OleDbConnection1
         Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_de_lot", System.Data.OleDb.OleDbType.[Integer], 0, "Numéro de lot"))
         Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_de_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro de meuble"))
-        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 1"))
-        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 2"))
-        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 3"))
-        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 4"))
+        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 1"))
+        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 2"))
+        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 3"))
+        Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 4"))
         Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Numéro_de_lot", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Numéro de lot", System.Data.DataRowVersion.Original, Nothing))
         Me.OleDbUpdateCommand7.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Numéro_de_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Numéro de meuble", System.Data.DataRowVersion.Original, Nothing))
         '
@@ -1988,10 +1988,10 @@ Partial Public Class Form1
         Me.OleDbInsertCommand8.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_lot", System.Data.OleDb.OleDbType.[Integer], 0, "Numéro lot"))
         Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro meuble"))
-        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 1"))
-        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 2"))
-        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 3"))
-        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 4"))
+        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 1"))
+        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 2"))
+        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 3"))
+        Me.OleDbInsertCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 4"))
         '
         'OleDbUpdateCommand8
         '
@@ -1999,10 +1999,10 @@ Partial Public Class Form1
         Me.OleDbUpdateCommand8.Connection = Me.OleDbConnection1
         Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_lot", System.Data.OleDb.OleDbType.[Integer], 0, "Numéro lot"))
         Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Numéro_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, "Numéro meuble"))
-        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 1"))
-        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 2"))
-        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 3"))
-        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.SmallInt, 0, "Quantité groupe 4"))
+        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_1", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 1"))
+        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_2", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 2"))
+        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_3", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 3"))
+        Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Quantité_groupe_4", System.Data.OleDb.OleDbType.[Integer], 0, "Quantité groupe 4"))
         Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Numéro_lot", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Numéro lot", System.Data.DataRowVersion.Original, Nothing))
         Me.OleDbUpdateCommand8.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Numéro_meuble", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Numéro meuble", System.Data.DataRowVersion.Original, Nothing))
         '
@@ -2020,7 +2020,7 @@ Partial Public Class Form1
         'Form1
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(640, 448)
+        Me.ClientSize = New System.Drawing.Size(880, 448)
         Me.Controls.Add(Me.TabControl1)
         Me.Menu = Me.MainMenu1
         Me.Name = "Form1"
