@@ -28,17 +28,17 @@ Public Class Form2
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents DataGrid1 As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents DataSet91 As TP2.DataSet9
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents DataGrid2 As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents DataSet101 As TP2.DataSet10
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents DataGrid3 As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
     Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents DataSet131 As TP2.DataSet13
@@ -46,26 +46,26 @@ Public Class Form2
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
-        Me.DataGrid1 = New System.Windows.Forms.DataGrid
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter
         Me.DataSet91 = New TP2.DataSet9
         Me.Label2 = New System.Windows.Forms.Label
-        Me.DataGrid2 = New System.Windows.Forms.DataGrid
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView
         Me.OleDbSelectCommand2 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDataAdapter2 = New System.Data.OleDb.OleDbDataAdapter
         Me.DataSet101 = New TP2.DataSet10
         Me.Label3 = New System.Windows.Forms.Label
-        Me.DataGrid3 = New System.Windows.Forms.DataGrid
+        Me.DataGridView3 = New System.Windows.Forms.DataGridView
         Me.OleDbSelectCommand3 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDataAdapter3 = New System.Data.OleDb.OleDbDataAdapter
         Me.DataSet131 = New TP2.DataSet13
         Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
-        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet91, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet101, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGrid3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet131, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -77,16 +77,16 @@ Public Class Form2
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Surface des caisses ordinaires"
         '
-        'DataGrid1
+        'DataGridView1
         '
-        Me.DataGrid1.DataMember = "Calcul surface caisses ordinaires"
-        Me.DataGrid1.DataSource = Me.DataSet91
-        Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.DataGrid1.Location = New System.Drawing.Point(8, 28)
-        Me.DataGrid1.Name = "DataGrid1"
-        Me.DataGrid1.ReadOnly = True
-        Me.DataGrid1.Size = New System.Drawing.Size(864, 156)
-        Me.DataGrid1.TabIndex = 1
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.DataMember = "Calcul surface caisses ordinaires"
+        Me.DataGridView1.DataSource = Me.DataSet91
+        Me.DataGridView1.Location = New System.Drawing.Point(8, 28)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.Size = New System.Drawing.Size(864, 156)
+        Me.DataGridView1.TabIndex = 1
         '
         'OleDbSelectCommand1
         '
@@ -110,16 +110,16 @@ Public Class Form2
         Me.Label2.TabIndex = 2
         Me.Label2.Text = "Surfaces des caisses à porte"
         '
-        'DataGrid2
+        'DataGridView2
         '
-        Me.DataGrid2.DataMember = "Calcul surfaces caisses à porte"
-        Me.DataGrid2.DataSource = Me.DataSet101
-        Me.DataGrid2.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.DataGrid2.Location = New System.Drawing.Point(8, 212)
-        Me.DataGrid2.Name = "DataGrid2"
-        Me.DataGrid2.ReadOnly = True
-        Me.DataGrid2.Size = New System.Drawing.Size(864, 156)
-        Me.DataGrid2.TabIndex = 3
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.DataMember = "Calcul surfaces caisses à porte"
+        Me.DataGridView2.DataSource = Me.DataSet101
+        Me.DataGridView2.Location = New System.Drawing.Point(8, 212)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.ReadOnly = True
+        Me.DataGridView2.Size = New System.Drawing.Size(864, 156)
+        Me.DataGridView2.TabIndex = 3
         '
         'OleDbSelectCommand2
         '
@@ -143,16 +143,16 @@ Public Class Form2
         Me.Label3.TabIndex = 4
         Me.Label3.Text = "Temps des lots ordinaires"
         '
-        'DataGrid3
+        'DataGridView3
         '
-        Me.DataGrid3.DataMember = "Calcul temps lot ordinaire"
-        Me.DataGrid3.DataSource = Me.DataSet131
-        Me.DataGrid3.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.DataGrid3.Location = New System.Drawing.Point(8, 396)
-        Me.DataGrid3.Name = "DataGrid3"
-        Me.DataGrid3.ReadOnly = True
-        Me.DataGrid3.Size = New System.Drawing.Size(864, 156)
-        Me.DataGrid3.TabIndex = 5
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.DataMember = "Calcul temps lot ordinaire"
+        Me.DataGridView3.DataSource = Me.DataSet131
+        Me.DataGridView3.Location = New System.Drawing.Point(8, 396)
+        Me.DataGridView3.Name = "DataGridView3"
+        Me.DataGridView3.ReadOnly = True
+        Me.DataGridView3.Size = New System.Drawing.Size(864, 156)
+        Me.DataGridView3.TabIndex = 5
         '
         'OleDbSelectCommand3
         '
@@ -176,19 +176,19 @@ Public Class Form2
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(880, 560)
-        Me.Controls.Add(Me.DataGrid1)
+        Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.DataGrid2)
+        Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.DataGrid3)
+        Me.Controls.Add(Me.DataGridView3)
         Me.Controls.Add(Me.Label3)
         Me.Name = "Form2"
         Me.Text = "Calculs"
-        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet91, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet101, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGrid3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet131, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
