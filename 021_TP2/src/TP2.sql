@@ -80,7 +80,7 @@ FROM [Dimensions caisses à porte];
 -- Time of an ordinary lot: for each of its boxes, the quantities of the four groups times the
 -- box's outer surface, summed per lot.
 CREATE VIEW [Calcul temps lot ordinaire] AS
-SELECT [Numéro de lot], SUM([Temps total]) AS [SommeDeTemps total]
+SELECT [Numéro de lot], ROUND(SUM([Temps total]), 3) AS [SommeDeTemps total]
 FROM (SELECT d.[Numéro de lot],
         (d.[Quantité groupe 1] + d.[Quantité groupe 2] + d.[Quantité groupe 3] + d.[Quantité groupe 4])
         * s.[SurfaceExt (m2)] AS [Temps total]
