@@ -45,5 +45,7 @@ namespace NCACTIVEXLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void AboutBox();
+
+        public virtual extern event _DNCActiveXEvents_DoFrameRateEventHandler DoFrameRate;
     }
 }

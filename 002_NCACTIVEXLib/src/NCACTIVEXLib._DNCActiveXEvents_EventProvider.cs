@@ -104,7 +104,7 @@ namespace NCACTIVEXLib
         
         public void Dispose()
         {
-            this.Finalize();
+            this.UnadviseAll();
             GC.SuppressFinalize(this);
         }
     }
