@@ -41,6 +41,7 @@ Partial Class Form2
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
