@@ -171,7 +171,7 @@ Partial Public Class frmPayroll
     ' Outputs : None
     '----------------------------------------------------------------------------------------------
 
-    Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
+    Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click, btnExit.Click
         Dim strInput As String
 
         ' Save the data to be exitted if data has not been saved
