@@ -163,7 +163,7 @@ Partial Public Class frmDialog
         Me.AcceptButton = Me.btnOk
         Me.AutoScaleBaseSize = New System.Drawing.Size(7, 15)
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(304, 264)
+        Me.ClientSize = New System.Drawing.Size(304, 320)
         Me.ControlBox = False
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnCancel, Me.btnOk, Me.txtPayRate, Me.lblPayRate, Me.cboPayType, Me.lblPayType, Me.txtSSNum, Me.lblSSNum, Me.txtPhoneNumber, Me.lblPhoneNumber, Me.txtLastName, Me.lblLastName, Me.txtFirstName, Me.lblFirstName})
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
