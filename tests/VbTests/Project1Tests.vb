@@ -185,6 +185,7 @@ Public Class Project1Tests
             counter.txtLateFees.Text = "9"
             members.lstMembers.SelectedIndex = 0
             Assert.Equal(Money(0D), counter.txtLateFees.Text)
+            members.btnBack.PerformClick()
         End Using
     End Sub
 
