@@ -8,7 +8,11 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Employees load only through Button1.
+        ' Under Mono a DataGridView bound while its list fills from empty loses the rows (and adds a
+        ' new one): the grids are bound after the fill.
+        Me.DataGridView2.DataSource = Nothing
         Me.Détails_commandes_completsTableAdapter.Fill(Me.COMPTOIRDataSet2.Détails_commandes_complets)
+        Me.DataGridView2.DataSource = Me.DétailsCommandesCompletsBindingSource
 
     End Sub
    
@@ -22,6 +26,7 @@ Public Class Form1
 
     Private Sub loadData()
         ' ClearBeforeFill is set, so reloading drops edits not yet saved.
+        Me.DataGridView1.DataSource = Nothing
         Me.EmployésTableAdapter.Fill(Me.COMPTOIRDataSet.Employés)
 
 
@@ -43,7 +48,8 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'Suppression de la ligne sélectionné du DataGridView 
-        DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+        ' Under Mono Rows.Remove takes a bound row off the grid only: its DataRowView is deleted.
+        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
         'Création de la variable d'instance de type de la table DataTable 
         Dim table As COMPTOIRDataSet.EmployésDataTable
         'Récupération de la Table Employé 

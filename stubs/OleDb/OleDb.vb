@@ -15,6 +15,7 @@ Namespace Global.System.Data.OleDb
         [Date]
         [Double]
         [Integer]
+        LongVarBinary
         LongVarWChar
         Numeric
         VarWChar
