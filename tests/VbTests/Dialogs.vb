@@ -1,10 +1,11 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 
 ''' <summary>
 ''' MsgBox and InputBox are modal: while a test's action runs, a WinForms timer closes each one
 ''' that opens, answers an InputBox with the next given text (Nothing clicks Cancel), clicks
 ''' the button of a message box whose text is the next answer, and hands any other modal form
-''' to onForm. Returns the texts shown.
+''' to onForm. Returns the texts shown. Each form is handled from the message queue, so that the
+''' timer also reaches a modal box that the handling itself opens.
 ''' </summary>
 Friend Module Dialogs
 
@@ -15,28 +16,33 @@ Friend Module Dialogs
     Function RunWith(action As Action, onForm As Action(Of Form), ParamArray answers() As String) As List(Of String)
         Dim shown As New List(Of String)
         Dim pending As New Queue(Of String)(answers)
+        Dim handled As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse Not f.Visible Then Continue For
-                    Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                    If text IsNot Nothing Then
-                        shown.Add(CStr(text.GetValue(f)))
-                        Dim button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) pending.Count > 0 AndAlso b.Text.Replace("&", "") = pending.Peek())
-                        If button IsNot Nothing Then pending.Dequeue() : button.PerformClick() Else f.Close()
-                    ElseIf f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Count = 1 Then
-                        shown.Add(f.Controls.OfType(Of Label)().First().Text)
-                        Dim answer = If(pending.Count > 0, pending.Dequeue(), Nothing)
-                        If answer Is Nothing Then
-                            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
-                        Else
-                            f.Controls.OfType(Of TextBox)().First().Text = answer
-                            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                        End If
-                    ElseIf onForm IsNot Nothing Then
-                        onForm(f)
-                    End If
+                    If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
+                    f.BeginInvoke(New MethodInvoker(
+                        Sub()
+                            If f.IsDisposed OrElse Not f.Visible Then Return
+                            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                            If text IsNot Nothing Then
+                                shown.Add(CStr(text.GetValue(f)))
+                                Dim button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) pending.Count > 0 AndAlso b.Text.Replace("&", "") = pending.Peek())
+                                If button IsNot Nothing Then pending.Dequeue() : button.PerformClick() Else f.Close()
+                            ElseIf f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Count = 1 Then
+                                shown.Add(f.Controls.OfType(Of Label)().First().Text)
+                                Dim answer = If(pending.Count > 0, pending.Dequeue(), Nothing)
+                                If answer Is Nothing Then
+                                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                                Else
+                                    f.Controls.OfType(Of TextBox)().First().Text = answer
+                                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                End If
+                            ElseIf onForm IsNot Nothing Then
+                                onForm(f)
+                            End If
+                        End Sub))
                 Next
             End Sub
         timer.Start()

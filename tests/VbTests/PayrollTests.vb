@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 Imports Payroll_UDT
 
 ''' <summary>019 PayrollUDT: employees added through frmDialog, shown and paid in frmShowEmp,
@@ -42,6 +42,13 @@ Public Class PayrollTests
     Private Shared Function Shown(form As frmPayroll, index As Integer) As frmShowEmp
         form.lstEmployees.SelectedIndex = index
         Return Application.OpenForms.OfType(Of frmShowEmp)().Last()
+    End Function
+
+    ''' <summary>The file dialogs start in the folder of the test, not in a Desktop that may not exist.</summary>
+    Private Shared Function StartIn(form As frmPayroll, folder As String) As frmPayroll
+        form.dlgSave.InitialDirectory = folder
+        form.dlgOpen.InitialDirectory = folder
+        Return form
     End Function
 
     ''' <summary>Types the path into the file dialog and clicks Save / Open.</summary>
@@ -143,15 +150,16 @@ Public Class PayrollTests
 
     <Fact>
     Public Sub SaveAs_then_Open_restores_the_employees_and_Save_rewrites_the_file()
-        Dim path = IO.Path.Combine(InFreshFolder(), "staff.dat")
-        Using form As New frmPayroll()
+        Dim folder = InFreshFolder()
+        Dim path = IO.Path.Combine(folder, "staff.dat")
+        Using form = StartIn(New frmPayroll(), folder)
             form.Show()
             AddTwo(form)
             Dialogs.RunWith(Sub() form.mnuFileSaveAs.PerformClick(), FileAnswer(path))
         End Using
 
         Module1.udtEmployees = Nothing
-        Using form As New frmPayroll()
+        Using form = StartIn(New frmPayroll(), folder)
             form.Show()
             Dialogs.RunWith(Sub() form.mnuFileOpen.PerformClick(), FileAnswer(path))
             Assert.Equal("Number of employees: 2", form.lblNumberofEmployees.Text)
@@ -167,7 +175,7 @@ Public Class PayrollTests
         End Using
 
         Module1.udtEmployees = Nothing
-        Using form As New frmPayroll()
+        Using form = StartIn(New frmPayroll(), folder)
             form.Show()
             Dialogs.RunWith(Sub() form.mnuFileOpen.PerformClick(), FileAnswer(path))
             Assert.Equal("Number of employees: 1", form.lblNumberofEmployees.Text)
