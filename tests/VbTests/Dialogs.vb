@@ -1,4 +1,4 @@
-﻿Imports System.Reflection
+Imports System.Reflection
 
 ''' <summary>
 ''' MsgBox and InputBox are modal: while a test's action runs, a WinForms timer closes each one

@@ -1,4 +1,4 @@
-﻿Imports Xunit
+Imports Xunit
 Imports Payroll_UDT
 
 ''' <summary>019 PayrollUDT: employees added through frmDialog, shown and paid in frmShowEmp,
