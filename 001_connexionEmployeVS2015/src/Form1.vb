@@ -75,7 +75,7 @@ Public Class Form1
 
         'Modification du Prenom dans la ligne sélectionné du DataGridView 
 
-        table.Rows(DataGridView1.CurrentRow.Index)("Prénom") = "Ben"
+        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView)("Prénom") = "Ben"
 
     End Sub
 End Class

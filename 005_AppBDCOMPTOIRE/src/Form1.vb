@@ -52,7 +52,7 @@ L0:
         i = DataGrid1.CurrentRowIndex
         t = DataSet11.Fournisseurs
         ' Delete only marks the row. It leaves the database when Sauver Modif runs Update.
-        t.Rows(i).Delete()
+        t.DefaultView(i).Delete()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -60,6 +60,6 @@ L0:
         Dim t As DataSet2.MessagersDataTable
         i = DataGrid2.CurrentRowIndex
         t = DataSet21.Messagers
-        t.Rows(i).Delete()
+        t.DefaultView(i).Delete()
     End Sub
 End Class

@@ -104,15 +104,18 @@ Public Class AppBDCOMPTOIRETests
     End Sub
 
     <Fact>
-    Public Sub Messagers_efface_record_then_sauver_modif_removes_the_row()
+    Public Sub Messagers_efface_record_twice_then_sauver_modif_removes_the_two_rows_selected()
         FreshDatabase()
         Using form = Messagers()
             form.DataGrid2.CurrentRowIndex = 0
             form.Button7.PerformClick()
+            ' The grid now shows United Package, Federal Shipping: its second row is Federal Shipping.
+            form.DataGrid2.CurrentRowIndex = 1
+            form.Button7.PerformClick()
             Assert.Empty(Dialogs.Run(Sub() form.Button3.PerformClick()))
         End Using
         Using form = Messagers()
-            Assert.Equal({"United Package", "Federal Shipping"}, Column(form.DataSet21.Messagers, "Nom du messager"))
+            Assert.Equal({"United Package"}, Column(form.DataSet21.Messagers, "Nom du messager"))
         End Using
     End Sub
 

@@ -44,14 +44,16 @@ Public Class ConnexionEmployeTests
     End Sub
 
     <Fact>
-    Public Sub Button4_then_Button2_stores_Ben_as_first_name_of_the_current_row()
+    Public Sub Button4_then_Button2_stores_Ben_as_first_name_of_the_current_row_of_the_sorted_grid()
         Using form = Started()
             form.Button1.PerformClick()
+            ' Sorted by Nom the grid shows Dubois, Gagnon, Lefèvre, Moreau: its second row is Marie Gagnon.
+            form.DataGridView1.Sort(form.NomDataGridViewTextBoxColumn, System.ComponentModel.ListSortDirection.Ascending)
             form.DataGridView1.CurrentCell = form.DataGridView1.Rows(1).Cells(1)
             form.Button4.PerformClick()
             form.Button2.PerformClick()
         End Using
-        Assert.Equal({"Sophie Dubois", "Ben Lefèvre", "Marie Gagnon", "Henri Moreau"}, Stored())
+        Assert.Equal({"Sophie Dubois", "Paul Lefèvre", "Ben Gagnon", "Henri Moreau"}, Stored())
     End Sub
 
     <Fact>
