@@ -880,10 +880,11 @@ namespace DessinerGraphiques2
             int nbIntervalles = Conversions.ToInteger(Math.Round(Conversion.Int(locationMaxMois / (double)(increment))));
 			float distance;
 
-            // The plot height is split into nbIntervalles + 1 gaps, so the top tick sits one gap
-            // below the end of the axis. For example, with a height of 352 the border is 35,
-            // giving 282 pixels; 282 / 13 is about 21.7 pixels per tick.
-            distance = Conversions.ToSingle((PicGraph.Height - 2 * bordureY) / (nbIntervalles + 1.0));
+            // The plot height is split into nbIntervalles gaps, so the top tick, labelled
+            // locationMaxMois, sits at the end of the axis, where the graphs draw that value. For
+            // example, with a height of 352 the border is 35, giving 282 pixels; 282 / 12 is 23.5
+            // pixels per tick.
+            distance = Conversions.ToSingle((PicGraph.Height - 2 * bordureY) / (double)nbIntervalles);
 
 			do
 			{
@@ -907,7 +908,7 @@ namespace DessinerGraphiques2
             largeurLettres = Conversions.ToSingle(0.2 * bordureX);
             nbIntervalles = Conversions.ToInteger(Math.Round(Conversion.Int(locationMaxMois / (double)(increment))));
 
-            distance = Conversions.ToSingle((PicGraph.Height - 2 * bordureY) / (nbIntervalles + 1.0));
+            distance = Conversions.ToSingle((PicGraph.Height - 2 * bordureY) / (double)nbIntervalles);
 
             // The rotation is applied on top of the translation and stays on g. This call must
             // therefore come after everything drawn without rotation.
@@ -925,9 +926,8 @@ namespace DessinerGraphiques2
 
 			do
 			{
-                // Heights are scaled against locationMaxMois, not against the top tick. The labels
-                // in DessinerlabelV are spaced over nbIntervalles + 1 gaps, so a point lines up
-                // with its label only approximately. A locationMaxMois of 0 would divide by zero
+                // Heights are scaled against locationMaxMois, the top tick's value, so a point
+                // lines up with the tick of its value. A locationMaxMois of 0 would divide by zero
                 // here.
                 a = Conversions.ToSingle(locationTotale[i] / (double)locationMaxMois * (PicGraph.Height - 2 * bordureY));
 

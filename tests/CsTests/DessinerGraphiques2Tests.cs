@@ -87,6 +87,26 @@ namespace CsTests
         }
 
         [Fact]
+        public void Histogram_bar_of_a_total_equal_to_a_tick_value_reaches_that_tick()
+        {
+            Click(form.Button5);
+            // With December at 1000 the largest total is January's 1310: ticks by 100 up to 1400.
+            Field<int[]>("locationTotale")[11] = 1000;
+            form.Button6.PerformClick();
+            var shot = Grab(form.PicGraph3);
+            int axis = (int)Math.Round(0.1 * form.PicGraph3.Width);
+            float slot = (form.PicGraph3.Width - 2 * axis) / 13f;
+            // Just right of the vertical axis only the horizontal axis (0) and the ticks are blue:
+            // from the bottom up, row k is the height of k * 100.
+            var ticks = Enumerable.Range(0, shot.Height).Reverse()
+                .Where(y => shot.GetPixel(axis + 2, y).ToArgb() == Color.Blue.ToArgb()).ToList();
+            Assert.Equal(15, ticks.Count);
+            int barTop = Enumerable.Range(0, shot.Height)
+                .First(y => shot.GetPixel(axis + (int)(12 * slot), y).ToArgb() == Color.Green.ToArgb());
+            Assert.InRange(barTop, ticks[10] - 1, ticks[10] + 1);
+        }
+
+        [Fact]
         public void Lines_by_category_draw_the_three_lines_and_the_typed_title()
         {
             form.TextBoxTitre.Text = "";
