@@ -144,7 +144,7 @@ Partial Public Class Form1
             rec("Longueur") = txtLon.Text
             rec("Profondeur") = txtProf.Text
             rec("Hauteur") = txtHaut.Text
-            rec("Facteur de correction") = txtFac.Text
+            rec("Facteur de correction") = Val(Replace(txtFac.Text, ",", "."))
             table.Rows.Add(rec)
         Else
             MsgBox("Mauvais numéro d'enregistrement")
@@ -168,7 +168,7 @@ Partial Public Class Form1
             table.Rows(i)("Longueur") = txtLon.Text
             table.Rows(i)("Profondeur") = txtProf.Text
             table.Rows(i)("Hauteur") = txtHaut.Text
-            table.Rows(i)("Facteur de correction") = txtFac.Text
+            table.Rows(i)("Facteur de correction") = Val(Replace(txtFac.Text, ",", "."))
         Else
             MsgBox("Mauvais numéro d'enregistrement")
         End If

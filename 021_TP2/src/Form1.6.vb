@@ -195,7 +195,7 @@ Partial Public Class Form1
             row2a("Longueur") = txtLon2.Text
             row2a("Profondeur") = txtProf2.Text
             row2a("Hauteur") = txtHaut2.Text
-            row2a("Facteur de correction") = txtFac2.Text
+            row2a("Facteur de correction") = Val(Replace(txtFac2.Text, ",", "."))
             row2a("Hauteur de la porte") = txtHautP2.Text
             row2a("Longueur de la porte") = txtLonP2.Text
             row2a("Nombre de surfaces finies") = txtNbS2.Text
@@ -260,7 +260,7 @@ Partial Public Class Form1
             table2.Rows(enr)("Longueur") = txtLon2.Text
             table2.Rows(enr)("Profondeur") = txtProf2.Text
             table2.Rows(enr)("Hauteur") = txtHaut2.Text
-            table2.Rows(enr)("Facteur de correction") = txtFac2.Text
+            table2.Rows(enr)("Facteur de correction") = Val(Replace(txtFac2.Text, ",", "."))
             table2.Rows(enr)("Hauteur de la porte") = txtHautP2.Text
             table2.Rows(enr)("Longueur de la porte") = txtLonP2.Text
             table2.Rows(enr)("Nombre de surfaces finies") = txtNbS2.Text

@@ -132,6 +132,37 @@ Public Class TP2Tests
     End Sub
 
     <Fact>
+    Public Sub Correction_factor_typed_with_a_point_or_a_comma_is_saved_as_the_same_number()
+        Dim count = "SELECT COUNT(*) FROM [Dimensions caisses ordinaires] WHERE [Facteur de correction] = 1.4"
+        Using form As New TP2.Form1()
+            form.Show()
+            Click(form, "butD", CInt(Sql(Db, "SELECT COUNT(*) FROM [Dimensions caisses ordinaires]")))
+            Type(form, "txtNum=10000008|txtNom=1|txtLon=100|txtProf=200|txtHaut=300|txtFac=1.4")
+            Assert.Empty(Dialogs.Run(Sub() Click(form, "butAjouter")))
+            Type(form, "txtNum=10000009|txtFac=1,4")
+            Assert.Empty(Dialogs.Run(Sub() Click(form, "butAjouter")))
+            Click(form, "butSauver")
+        End Using
+        Assert.Equal(2L, Sql(Db, count))
+    End Sub
+
+    ''' <summary>The program was written for fr-CA, whose short date is the aaaa-mm-jj that the
+    ''' lot tabs check.</summary>
+    <Fact>
+    Public Sub Under_fr_CA_Modifier_of_a_loaded_lot_passes_the_date_check()
+        Dim saved = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-CA")
+        Try
+            Using form As New TP2.Form1()
+                form.Show()
+                Assert.Empty(Dialogs.Run(Sub() Click(form, "butModifier3")))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Saving_the_lots_refreshes_the_lot_lists_of_the_dependent_tabs()
         Using form As New TP2.Form1()
             form.Show()
