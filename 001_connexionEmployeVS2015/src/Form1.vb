@@ -47,6 +47,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' With no current row (no employees loaded) there is no employee to delete.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         'Suppression de la ligne sélectionné du DataGridView 
         ' Under Mono Rows.Remove takes a bound row off the grid only: its DataRowView is deleted.
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
@@ -54,13 +56,6 @@ Public Class Form1
         Dim table As COMPTOIRDataSet.EmployésDataTable
         'Récupération de la Table Employé 
         table = Me.COMPTOIRDataSet.Employés
-        'Supprimer l'élèment(ligne) d'index 0 de la table Employé 
-  
-        table.Rows(0).Delete()
-        'Supprimer l'élèment(ligne) de l'index correspondant à votre choix
-
-        table.Rows(DataGridView1.CurrentRow.Index).Delete()
-
 
     End Sub
 

@@ -70,7 +70,11 @@ namespace NCACTIVEXLib
         public void remove_DoFrameRate(_DNCActiveXEvents_DoFrameRateEventHandler handler)
         {
             // Only the first sink whose delegate equals the handler is removed. A handler that is
-            // not found leaves everything unchanged.
+            // not found, or a remove with no sink left, leaves everything unchanged.
+            if (this.m_aEventSinkHelpers == null)
+            {
+                return;
+            }
             int count = this.m_aEventSinkHelpers.Count;
             for (int i = 0; i < count; i++)
             {
@@ -80,8 +84,7 @@ namespace NCACTIVEXLib
                     this.m_aEventSinkHelpers.RemoveAt(i);
                     this.m_ConnectionPoint.Unadvise(_DNCActiveXEvents_SinkHelper.m_dwCookie);
                     // When the last sink goes, the connection point and list are cleared. The next
-                    // add then calls Init again. Remove after that point throws, because the list
-                    // is null.
+                    // add then calls Init again.
                     if (count <= 1)
                     {
                         this.m_ConnectionPoint = null;

@@ -51,8 +51,9 @@ L0:
         Dim t As DataSet1.FournisseursDataTable
         i = DataGrid1.CurrentRowIndex
         t = DataSet11.Fournisseurs
-        ' Delete only marks the row. It leaves the database when Sauver Modif runs Update.
-        t.DefaultView(i).Delete()
+        ' Delete only marks the row. It leaves the database when Sauver Modif runs Update. With
+        ' no current row (index -1) nothing is deleted.
+        If i >= 0 Then t.DefaultView(i).Delete()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -60,6 +61,6 @@ L0:
         Dim t As DataSet2.MessagersDataTable
         i = DataGrid2.CurrentRowIndex
         t = DataSet21.Messagers
-        t.DefaultView(i).Delete()
+        If i >= 0 Then t.DefaultView(i).Delete()
     End Sub
 End Class

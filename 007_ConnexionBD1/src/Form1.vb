@@ -22,7 +22,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Clearing first replaces rows instead of merging them, discarding unsaved edits. Rows(1) is
-    ''' the second row, so fewer than two rows raise an error. Writing "Ben" marks that row
+    ''' the second row, shown and renamed only when there is one. Writing "Ben" marks that row
     ''' modified, so the next save sends it.
     ''' </summary>
     Private Sub loadData()
@@ -44,11 +44,13 @@ Partial Public Class Form1
         'Afficher no. de lignes dans la zone de texte
         TextBoxNombre.Text = Str(i)
 
-        'Afficher une info. d'une table dans la zone de texte
-        TextBoxNom.Text = dt.Rows(1).Item(2)
+        If i > 1 Then
+            'Afficher une info. d'une table dans la zone de texte
+            TextBoxNom.Text = dt.Rows(1).Item(2)
 
-        'Remplacer qq info. dans la table
-        dt.Rows(1).Item(2) = "Ben"
+            'Remplacer qq info. dans la table
+            dt.Rows(1).Item(2) = "Ben"
+        End If
 
     End Sub
 

@@ -52,6 +52,9 @@ Public Class Form1
         gr.DrawString("Cours PRO-1024.", polignol, crayon, 25, 150)
 
         ' Libère les resources
+        polignol.Dispose()
+        crayon.Dispose()
+        pinceau.Dispose()
         gr.Dispose()
     End Sub
 

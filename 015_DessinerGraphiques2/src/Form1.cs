@@ -834,6 +834,7 @@ namespace DessinerGraphiques2
 			bordureX = Conversions.ToInteger(Math.Round((0.1 * PicGraph.Width)));
 
 			//Dessiner les axes
+			if (g != null) g.Dispose();
 			g = PicGraph.CreateGraphics();
 			// The origin moves to the bottom-left corner inside a 10% border, so positive heights
 			// are drawn with a negative y. The Dessine* and label methods depend on this transform
@@ -1191,8 +1192,14 @@ namespace DessinerGraphiques2
 			int arc;
             int moisV;
             moisV = Conversions.ToInteger(Math.Round(Conversion.Val(TextBoxMOIS.Text)));
+            // A month outside 0-11 has no data, so no pie is drawn.
+            if (moisV < 0 || moisV >= locationTotale.Length)
+            {
+                return;
+            }
 
 			//Trouver les dimensions du Graph.
+			if (g != null) g.Dispose();
 			g = PicGraph4.CreateGraphics();
 
 			// The pie fits in the shorter side as a square, and the square is centred along the

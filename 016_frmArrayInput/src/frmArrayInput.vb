@@ -3,7 +3,7 @@ Public Class frmArrayInput
 #Region " Variables "
 
     ''' <summary>
-    ''' Upper bound 25 gives 26 slots, indexes 0 to 25.
+    ''' Upper bound 25 gives 26 slots, indexes 0 to 25; the load grows it to fit the file.
     ''' </summary>
     Private decPrices(25) As Decimal ' Ceates the array
     Private intNumPrices As Integer ' Number of prices read
@@ -52,6 +52,7 @@ Public Class frmArrayInput
         ' "Do Loop Until" loop that loops until the end of the file. It adds 1 to the integer up top each time.
         ' It reads each price into the array at the index given by the integer.
         Do Until EOF(5)
+            ReDim Preserve decPrices(intNumPrices)
             Input(5, decPrices(intNumPrices))
             intNumPrices = intNumPrices + 1
 
@@ -104,6 +105,12 @@ Public Class frmArrayInput
     End Sub
 
     Private Sub btnMaxPrice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMaxPrice.Click
+
+        ' An empty file leaves no price to compare.
+        If intNumPrices = 0 Then
+            MsgBox("No values to compare!")
+            Exit Sub
+        End If
 
         ' Creates two variables.
         Dim decMaxPrice As Decimal = decPrices(0)

@@ -36,6 +36,8 @@ Public Class Form1
 
         ' Draw Rectangle using g[raphics], p[en], and coordinates
         g.DrawRectangle(p, 25, 25, 250, 250)
+        p.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -53,6 +55,7 @@ Public Class Form1
 
         ' Clear all graphics from pnlGraphicsDisplay 
         g.Clear(pnlGraphicsDisplay.BackColor)
+        g.Dispose()
 
     End Sub
 
@@ -71,6 +74,8 @@ Public Class Form1
 
         ' Draw Circle using g[raphics], b[rush], and coordinates
         g.FillEllipse(b, 20, 10, 100, 100)
+        b.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -113,6 +118,9 @@ Public Class Form1
         g.DrawString("(92,210)", myfont, b, 82, 215)
         g.DrawString("(30,118)", myfont, b, 0, 98)
         g.DrawString("(80,80)", myfont, b, 40, 70)
+        myfont.Dispose()
+        b.Dispose()
+        g.Dispose()
 
     End Sub
 

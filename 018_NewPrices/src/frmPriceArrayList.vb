@@ -21,11 +21,15 @@ Public Class frmPriceArrayList
         ' Entries are appended to whatever the list already holds, so each call adds the whole
         ' file again. The file path is relative to the current directory.
         FileOpen(1, "Prices.txt", OpenMode.Input)
-        Do Until EOF(1)
-            Input(1, Price)
-            MPriceArray.Add(Price)
-        Loop
-        FileClose(1)
+        ' The file is closed even when an entry is not a number, so Load Array can open it again.
+        Try
+            Do Until EOF(1)
+                Input(1, Price)
+                MPriceArray.Add(Price)
+            Loop
+        Finally
+            FileClose(1)
+        End Try
     End Sub
     Private Sub frmPriceArrayList_Load _
         (ByVal sender As System.Object, _
@@ -60,8 +64,11 @@ Public Class frmPriceArrayList
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' Add a Price
         Dim Price As Decimal
-        ' Cancel or non-numeric text makes CDec throw.
-        Price = CDec(InputBox("Input price to be added.", "Prices"))
+        Dim strPrice As String
+        ' Cancel, or text that is not a number, adds nothing.
+        strPrice = InputBox("Input price to be added.", "Prices")
+        If Not IsNumeric(strPrice) Then Exit Sub
+        Price = CDec(strPrice)
         ' The list box shows this change only after DisplayList runs.
         MPriceArray.Add(Price)
     End Sub
@@ -69,7 +76,11 @@ Public Class frmPriceArrayList
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' Delete a Price
         Dim Price As Decimal
-        Price = CDec(InputBox("Input price to be deleted.", "Prices"))
+        Dim strPrice As String
+        ' Cancel, or text that is not a number, deletes nothing.
+        strPrice = InputBox("Input price to be deleted.", "Prices")
+        If Not IsNumeric(strPrice) Then Exit Sub
+        Price = CDec(strPrice)
         If MPriceArray.Contains(Price) Then
             ' Only the first matching entry is removed; duplicates stay.
             MPriceArray.Remove(Price)

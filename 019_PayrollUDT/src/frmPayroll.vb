@@ -72,7 +72,8 @@ Partial Public Class frmPayroll
     '----------------------------------------------------------------------------------------------
 
     Private Sub lstEmployees_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstEmployees.SelectedIndexChanged
-        ShowEmployee()
+        ' A selection cleared by a delete or an open shows nothing.
+        If lstEmployees.SelectedIndex <> -1 Then ShowEmployee()
     End Sub
 
     '----------------------------------------------------------------------------------------------
@@ -102,6 +103,11 @@ Partial Public Class frmPayroll
 
         ' A value of 1 is DialogResult.OK.
         If dlgAdd.DialogResult = 1 Then
+            ' A pay rate that is not a number adds no employee, to the list or to the array.
+            If Not IsNumeric(dlgAdd.txtPayRate.Text) Then
+                MsgBox("The pay rate must be a number.")
+                Exit Sub
+            End If
             ' Each column is padded to 15 characters so the fixed-width list lines up under the
             ' column labels.
             strEmp = Spacer(dlgAdd.txtLastName.Text, 15) & vbTab
@@ -116,8 +122,7 @@ Partial Public Class frmPayroll
             udtNewEmp.strPhone = dlgAdd.txtPhoneNumber.Text
             udtNewEmp.strSSNum = dlgAdd.txtSSNum.Text
             udtNewEmp.strPayType = dlgAdd.cboPayType.Text
-            ' The text is converted to Decimal implicitly, so non-numeric text throws at this
-            ' line.
+            ' The text is converted to Decimal implicitly; it was checked to be a number above.
             udtNewEmp.decPayRate = dlgAdd.txtPayRate.Text
 
             ' The array keeps one slot beyond the count. With 3 employees the bounds become 0 to
@@ -258,7 +263,10 @@ Partial Public Class frmPayroll
         dlgSave.Filter = "All files(*.*)|*.*|Datafiles(*.dat)|*.dat"
         dlgSave.FilterIndex = 2
 
-        dlgSave.ShowDialog()
+        ' Cancelling saves nothing and keeps the current file name.
+        If dlgSave.ShowDialog() = DialogResult.Cancel Then
+            Exit Sub
+        End If
         strFileName = dlgSave.FileName
 
         ' Tests the fileinfo object to see if the file exists

@@ -25,9 +25,9 @@ Public Class frmShowEmp
         ' of the rate, e.g. 52,000 / 52 = 1,000.00.
         If strPayType = "Hourly" Then
             'Process hourly employee
-            'if hours worked has not been entered on the screen
+            'if hours worked has not been entered on the screen, or is not a number,
             '  then ask user to enter the hours worked
-            If txtHrsWorked.Text = "" Then
+            If Not IsNumeric(txtHrsWorked.Text) Then
                 txtHrsWorked.Text = InputBox("Please input hours worked")
                 ' The first click only fills in the hours and stops, so a second click is needed
                 ' before gross and net pay appear.

@@ -47,25 +47,25 @@ Partial Friend Class frmEventDriven
 	''' <summary>
 	''' Running totals, reset to zero only by Clear.
 	''' </summary>
-	Private intSum As Integer
+	Private intSum As Long
 	Private intNumValues As Integer
 	''' <summary>
-	''' Only empty text is rejected here. Text that CInt cannot convert throws, and a sum beyond
-	''' Integer range throws OverflowException.
+	''' Empty text, or text that is not a number, is refused with a message. Values and their sum
+	''' are kept as Long.
 	''' </summary>
 	Private Sub btnCalc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalc.Click
 		
-		Dim intValue As Integer
+		Dim intValue As Long
 
 		'Ensure the user has entered a value to calculate
-		If txtTheValue.Text = "" Then
+		If Not IsNumeric(txtTheValue.Text) Then
 			MsgBox("You should enter a value.")
 			txtTheValue.Focus()
 			Exit Sub
 		End If
 
 		'Collect the number from the user interface
-		intValue = CInt(txtTheValue.Text)
+		intValue = CLng(txtTheValue.Text)
 
 		'Sum the values in a variable.
 		intSum = intSum + intValue

@@ -48,11 +48,12 @@ Partial Friend Class frmForNext
     Private Sub cmdCalc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalc.Click
         Dim i As Integer
         Dim MaxNum As Integer
-        Dim Sum As Integer
-        Dim Num As Integer
+        Dim Sum As Long
+        Dim Num As Long
+        Dim strValue As String
 
         Sum = 0
-        If txtNumValues.Text = "" Then
+        If Not IsNumeric(txtNumValues.Text) Then
             MsgBox("Please enter number of values to be summed")
             Exit Sub
         End If
@@ -60,7 +61,10 @@ Partial Friend Class frmForNext
         MaxNum = CInt(txtNumValues.Text)
         ' A count of zero or less skips the loop, so no prompts appear and the total shows 0.
         For i = 1 To MaxNum
-            Num = CInt(InputBox("Enter next value"))
+            strValue = InputBox("Enter next value")
+            ' Cancel, or text that is not a number, ends the entry: the values given are summed.
+            If Not IsNumeric(strValue) Then Exit For
+            Num = CLng(strValue)
             Sum = Sum + Num
             lstEntries.Items.Add(CStr(Num))
         Next i

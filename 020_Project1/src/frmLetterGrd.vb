@@ -52,7 +52,10 @@ Friend Class frmLetterGrd
     ' Write the code for the Letter Grade button in this form
 
     Private Sub btnLetter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnLetter.Click
-        ' CInt throws if the box is empty or not a number.
+        If Not IsNumeric(txtAverage.Text) Or Not IsNumeric(txtAbsences.Text) Then
+            MsgBox("Please enter the average and the absences.")
+            Exit Sub
+        End If
         Dim AveStd As Integer = CInt(txtAverage.Text)
         Dim AbsStd As Integer = CInt(txtAbsences.Text)
 

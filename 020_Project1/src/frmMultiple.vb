@@ -156,6 +156,6 @@ Friend Class frmMultiple
 			strPartID(intNumPrices) = strFields(0)
 			intNumPrices = intNumPrices + 1
 		Loop 
-		FileClose(5)
+		objReadFile.Close()
 	End Sub
 End Class

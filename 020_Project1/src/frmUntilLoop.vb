@@ -6,31 +6,34 @@ Friend Class frmUntilLoop
     End Sub
 
     Private Sub btnCalc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCalc.Click
-        Dim NumValues, Entry, Sum, Count As Integer
+        Dim NumValues, Entry, Count As Integer
+        Dim Sum As Long
         Dim DataFilename As String
 
 
         DataFilename = InputBox("Input filename for data file")
         ' File number 10 must match the EOF, Input and FileClose calls below.
         FileOpen(10, DataFilename, OpenMode.Input)
+        ' The file is closed even when an entry is not a number, so the next Calc can open it.
+        Try
+            ' Batch processing
+            Sum = 0 : Count = 0
+            ' An empty file skips the loop, so Count and Sum show 0.
+            Do While Not EOF(10)
+                Input(10, Entry)
+                Sum = Sum + Entry
+                Count = Count + 1
+                ' Entries are appended without clearing, so repeated runs accumulate until Clear.
+                lstEntries.Items.Add(CStr(Entry))
+            Loop
 
-        ' Batch processing
-        Sum = 0 : Count = 0
-        ' An empty file skips the loop, so Count and Sum show 0.
-        Do While Not EOF(10)
-            Input(10, Entry)
-            ' A total beyond the Integer range raises an overflow exception.
-            Sum = Sum + Entry
-            Count = Count + 1
-            ' Entries are appended without clearing, so repeated runs accumulate until Clear.
-            lstEntries.Items.Add(CStr(Entry))
-        Loop
-
-        ' Display result
-        txtNumValues.Text = CStr(Count)
-        txtSum.Text = CStr(Sum)
-        lstEntries.Items.Add("Sum is " & Sum)
-        FileClose(10)
+            ' Display result
+            txtNumValues.Text = CStr(Count)
+            txtSum.Text = CStr(Sum)
+            lstEntries.Items.Add("Sum is " & Sum)
+        Finally
+            FileClose(10)
+        End Try
     End Sub
 
     Private Sub btnClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnClear.Click

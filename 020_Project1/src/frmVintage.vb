@@ -83,6 +83,8 @@ Friend Class frmVintage
 
 
                 txtDVDName.Text = ""
+                ' With no type selected, choosing the same type again for the next film sets the price.
+                lstTypes.SelectedIndex = -1
                 txtDVDPrice.Text = ""
                 Dim i As Integer
                 For i = 0 To 2
@@ -104,6 +106,7 @@ Friend Class frmVintage
     Private Sub btnClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnClear.Click
         txtCustName.Text = ""
         txtDVDName.Text = ""
+        lstTypes.SelectedIndex = -1
         txtDVDPrice.Text = ""
         txtTaxes.Text = ""
         txtAmountDue.Text = ""

@@ -109,13 +109,15 @@ Partial Public Class Form1
         nbEnr = table.Count
         txtNomEnr.Text = nbEnr
         txtNumEnr.Text = "0"
-        ' Shows record 0, so the table must hold at least one row.
-        txtNum.Text = table.Rows(0)("Numéro du meuble")
-        txtNom.Text = table.Rows(0)("Nombre de tiroirs")
-        txtLon.Text = table.Rows(0)("Longueur")
-        txtProf.Text = table.Rows(0)("Profondeur")
-        txtHaut.Text = table.Rows(0)("Hauteur")
-        txtFac.Text = table.Rows(0)("Facteur de correction")
+        ' Shows record 0 when there is one.
+        If nbEnr > 0 Then
+            txtNum.Text = table.Rows(0)("Numéro du meuble")
+            txtNom.Text = table.Rows(0)("Nombre de tiroirs")
+            txtLon.Text = table.Rows(0)("Longueur")
+            txtProf.Text = table.Rows(0)("Profondeur")
+            txtHaut.Text = table.Rows(0)("Hauteur")
+            txtFac.Text = table.Rows(0)("Facteur de correction")
+        End If
 
     End Sub
 
@@ -161,7 +163,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         i = Val(txtNumEnr.Text)
-        If (i >= 0) And (i < nbEnr) Then
+        If (i >= 0) And (i < nbEnr) AndAlso table.Rows(i).RowState <> DataRowState.Deleted Then
 
             table.Rows(i)("Numéro du meuble") = txtNum.Text
             table.Rows(i)("Nombre de tiroirs") = txtNom.Text
@@ -178,7 +180,7 @@ Partial Public Class Form1
     Private Sub butEffacer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butEffacer.Click
         Dim i As Integer
         i = Val(txtNumEnr.Text)
-        If (i >= 0) And (i < nbEnr) Then
+        If (i >= 0) And (i < nbEnr) AndAlso table.Rows(i).RowState <> DataRowState.Deleted Then
             ' Delete only marks a loaded row as deleted. The row stays in Rows until the save, so
             ' later indexes and nbEnr still match.
             table.Rows(i).Delete()
@@ -205,14 +207,14 @@ Partial Public Class Form1
         Dim i As Integer
         Dim a As Integer
 
-        a = CInt(txtNumEnr.Text)
+        a = CInt(Val(txtNumEnr.Text))
         a = a + 1
         If (a < nbEnr) Then
 
             i = Val(txtNumEnr.Text) + 1
-            txtNumEnr.Text = CInt(txtNumEnr.Text) + 1
+            txtNumEnr.Text = CInt(Val(txtNumEnr.Text)) + 1
 
-            If (i >= 0) And (i < nbEnr) Then
+            If (i >= 0) And (i < nbEnr) AndAlso table.Rows(i).RowState <> DataRowState.Deleted Then
 
                 txtNum.Text = table.Rows(i)("Numéro du meuble")
                 txtNom.Text = table.Rows(i)("Nombre de tiroirs")
@@ -227,7 +229,7 @@ Partial Public Class Form1
             ' One step past the last record gives an empty form for a new entry. With 5 records,
             ' moving right from 4 shows slot 5; moving right from 5 does nothing.
             If (a = nbEnr) Then
-                txtNumEnr.Text = CInt(txtNumEnr.Text) + 1
+                txtNumEnr.Text = CInt(Val(txtNumEnr.Text)) + 1
                 txtNum.Text = ""
                 txtNom.Text = ""
                 txtLon.Text = ""
@@ -243,16 +245,16 @@ Partial Public Class Form1
         Dim i As Integer
         Dim a As Integer
 
-        a = CInt(txtNumEnr.Text)
+        a = CInt(Val(txtNumEnr.Text))
         a = a - 1
         ' There is no move before record 0. From the blank slot nbEnr, this returns to the last
         ' record.
         If (a >= 0) Then
 
             i = Val(txtNumEnr.Text) - 1
-            txtNumEnr.Text = CInt(txtNumEnr.Text) - 1
+            txtNumEnr.Text = CInt(Val(txtNumEnr.Text)) - 1
 
-            If (i >= 0) And (i < nbEnr) Then
+            If (i >= 0) And (i < nbEnr) AndAlso table.Rows(i).RowState <> DataRowState.Deleted Then
 
                 txtNum.Text = table.Rows(i)("Numéro du meuble")
                 txtNom.Text = table.Rows(i)("Nombre de tiroirs")

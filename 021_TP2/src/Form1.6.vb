@@ -152,19 +152,21 @@ Partial Public Class Form1
         ' run from 0 to nbEnr2 - 1.
         txtNomEnr2.Text = nbEnr2
         txtNumEnr2.Text = "0"
-        ' An empty table makes Rows(0) throw.
-        txtNum2.Text = table2.Rows(0)("Numéro du meuble")
-        txtNom2.Text = table2.Rows(0)("Nombre de tiroirs")
-        txtPor2.Text = table2.Rows(0)("Nombre de portes")
-        txtLon2.Text = table2.Rows(0)("Longueur")
-        txtProf2.Text = table2.Rows(0)("Profondeur")
-        txtHaut2.Text = table2.Rows(0)("Hauteur")
-        txtFac2.Text = table2.Rows(0)("Facteur de correction")
-        txtHautP2.Text = table2.Rows(0)("Hauteur de la porte")
-        txtLonP2.Text = table2.Rows(0)("Longueur de la porte")
-        txtNbS2.Text = table2.Rows(0)("Nombre de surfaces finies")
-        txtLonT2.Text = table2.Rows(0)("Longueur des tablettes")
-        txtProfT2.Text = table2.Rows(0)("Profondeur des tablettes")
+        ' An empty table shows no record.
+        If nbEnr2 > 0 Then
+            txtNum2.Text = table2.Rows(0)("Numéro du meuble")
+            txtNom2.Text = table2.Rows(0)("Nombre de tiroirs")
+            txtPor2.Text = table2.Rows(0)("Nombre de portes")
+            txtLon2.Text = table2.Rows(0)("Longueur")
+            txtProf2.Text = table2.Rows(0)("Profondeur")
+            txtHaut2.Text = table2.Rows(0)("Hauteur")
+            txtFac2.Text = table2.Rows(0)("Facteur de correction")
+            txtHautP2.Text = table2.Rows(0)("Hauteur de la porte")
+            txtLonP2.Text = table2.Rows(0)("Longueur de la porte")
+            txtNbS2.Text = table2.Rows(0)("Nombre de surfaces finies")
+            txtLonT2.Text = table2.Rows(0)("Longueur des tablettes")
+            txtProfT2.Text = table2.Rows(0)("Profondeur des tablettes")
+        End If
 
     End Sub
 
@@ -214,7 +216,7 @@ Partial Public Class Form1
         Dim enr As Integer
 
         enr = Val(txtNumEnr2.Text)
-        If (enr >= 0 And enr < nbEnr2) Then
+        If (enr >= 0 And enr < nbEnr2) AndAlso table2.Rows(enr).RowState <> DataRowState.Deleted Then
             ' Delete only marks the row; it stays in Rows until the update writes it, so the
             ' indexes of the other records do not shift before saving.
             table2.Rows(enr).Delete()
@@ -253,7 +255,7 @@ Partial Public Class Form1
         enr = Val(txtNumEnr2.Text)
         ' The upper bound excludes the blank slot past the last record, so changes apply only to
         ' an existing row.
-        If (enr >= 0 And enr < nbEnr2) Then
+        If (enr >= 0 And enr < nbEnr2) AndAlso table2.Rows(enr).RowState <> DataRowState.Deleted Then
             table2.Rows(enr)("Numéro du meuble") = txtNum2.Text
             table2.Rows(enr)("Nombre de tiroirs") = txtNom2.Text
             table2.Rows(enr)("Nombre de portes") = txtPor2.Text
@@ -276,17 +278,17 @@ Partial Public Class Form1
         Dim enr As Integer
         Dim i As Integer
 
-        ' CInt throws on text that is not a number, while Val below reads such text as 0.
-        i = CInt(txtNumEnr2.Text) + 1
+        ' Val reads text that is not a number as 0, so such a position moves to record 1.
+        i = CInt(Val(txtNumEnr2.Text)) + 1
 
         If (i < nbEnr2) Then
 
             enr = Val(txtNumEnr2.Text) + 1
-            txtNumEnr2.Text = CInt(txtNumEnr2.Text) + 1
+            txtNumEnr2.Text = CInt(Val(txtNumEnr2.Text)) + 1
 
             ' Only a negative index fails here. For example, "-3" becomes -2, which is already
             ' written to txtNumEnr2 before the message shows.
-            If (enr >= 0) And (enr < nbEnr2) Then
+            If (enr >= 0) And (enr < nbEnr2) AndAlso table2.Rows(enr).RowState <> DataRowState.Deleted Then
 
                 txtNum2.Text = table2.Rows(enr)("Numéro du meuble")
                 txtNom2.Text = table2.Rows(enr)("Nombre de tiroirs")
@@ -311,7 +313,7 @@ Partial Public Class Form1
 
             ' One step past the last record leaves the fields blank for a new entry. For example,
             ' with 5 records, index 4 moves to 5, and from 5 the button does nothing.
-            txtNumEnr2.Text = CInt(txtNumEnr2.Text) + 1
+            txtNumEnr2.Text = CInt(Val(txtNumEnr2.Text)) + 1
             txtNum2.Text = ""
             txtNom2.Text = ""
             txtPor2.Text = ""

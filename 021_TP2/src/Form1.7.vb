@@ -17,8 +17,8 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr2.Text) - 1
-        ' A position box that is not a number makes CInt raise an exception before this test.
+        num = CInt(Val(txtNumEnr2.Text)) - 1
+        ' Val reads a position box that is not a number as 0, so nothing happens.
         If num < 0 Then
             'lorsque le numéro d'enregistrement est 0,
             'il est impossible de naviguer vers le précédent          
@@ -27,9 +27,9 @@ Partial Public Class Form1
             'il est possible de naviguer vers le précédent          
             num1 = Val(txtNumEnr2.Text) - 1
             '-------------------------------------------------
-            txtNumEnr2.Text = CStr(CInt(txtNumEnr2.Text) - 1)
+            txtNumEnr2.Text = CStr(CInt(Val(txtNumEnr2.Text)) - 1)
             '-------------------------------------------------
-            If num1 >= 0 And num1 < nbEnr2 Then
+            If num1 >= 0 And num1 < nbEnr2 AndAlso table2.Rows(num1).RowState <> DataRowState.Deleted Then
                 ' Every column name below must match table2 exactly. A null cell raises an
                 ' exception when it is converted to text.
                 txtNum2.Text = table2.Rows(num1).Item("Numéro du meuble")
@@ -206,7 +206,7 @@ Partial Public Class Form1
         numEnr = Val(txtNumEnr3.Text)
         ' The upper bound is strict here. Position nbEnr3 is the blank slot and has no row to
         ' change.
-        If numEnr >= 0 And numEnr < nbEnr3 Then
+        If numEnr >= 0 And numEnr < nbEnr3 AndAlso table3.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est modifié dans la table
             '--------------------------------------------
@@ -236,7 +236,7 @@ Partial Public Class Form1
         numEnr = Val(txtNumEnr3.Text)
         ' Delete marks a loaded row as deleted but keeps it in Rows. The rows after it keep their
         ' indexes, so nbEnr3 stays a valid bound until the save reloads the table.
-        If numEnr >= 0 And numEnr < nbEnr3 Then
+        If numEnr >= 0 And numEnr < nbEnr3 AndAlso table3.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est effacé dans le dataset
             '--------------------------------------------
@@ -293,7 +293,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr3.Text) + 1
+        num = CInt(Val(txtNumEnr3.Text)) + 1
 
         ' Positions 0 to nbEnr3 - 1 show rows, and position nbEnr3 is the blank slot for a new
         ' entry. For example, with 3 rows: pressing at 1 shows row 2, pressing at 2 clears the
@@ -304,9 +304,9 @@ Partial Public Class Form1
             'vers le suivant         
             num1 = Val(txtNumEnr3.Text) + 1
             '-------------------------------------------------
-            txtNumEnr3.Text = CStr(CInt(txtNumEnr3.Text) + 1)
+            txtNumEnr3.Text = CStr(CInt(Val(txtNumEnr3.Text)) + 1)
             '-------------------------------------------------
-            If num1 >= 0 And num1 < nbEnr3 Then
+            If num1 >= 0 And num1 < nbEnr3 AndAlso table3.Rows(num1).RowState <> DataRowState.Deleted Then
                 '#############################################################
                 'Correction 1
                 '#############################################################
@@ -323,7 +323,7 @@ Partial Public Class Form1
             'égal au nombre d'enregistrements, il est possible
             'de naviguer vers le nouvel enregistrement
             '------------------------------------------------- 
-            txtNumEnr3.Text = CStr(CInt(txtNumEnr3.Text) + 1)
+            txtNumEnr3.Text = CStr(CInt(Val(txtNumEnr3.Text)) + 1)
             '-------------------------------------------------
 
             ' affichage dun nouvel enregsirement vide 
@@ -346,7 +346,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr3.Text) - 1
+        num = CInt(Val(txtNumEnr3.Text)) - 1
         ' At position 0 the handler changes nothing and shows no message.
         If num < 0 Then
             'lorsque le numéro d'enregistrement est 0,
@@ -357,10 +357,10 @@ Partial Public Class Form1
             'il est possible de naviguer vers le précédent          
             num1 = Val(txtNumEnr3.Text) - 1
             '-------------------------------------------------
-            txtNumEnr3.Text = CStr(CInt(txtNumEnr3.Text) - 1)
+            txtNumEnr3.Text = CStr(CInt(Val(txtNumEnr3.Text)) - 1)
             '-------------------------------------------------
 
-            If num1 >= 0 And num1 <= nbEnr3 Then
+            If num1 >= 0 And num1 < nbEnr3 AndAlso table3.Rows(num1).RowState <> DataRowState.Deleted Then
 
                 txtNumLot.Text = table3.Rows(num1).Item("Numéro de lot")
                 txtDate.Text = table3.Rows(num1).Item("Date désirée")
@@ -509,7 +509,7 @@ Partial Public Class Form1
 
         numEnr = Val(txtNumEnr4.Text)
         ' Strict bound: position nbEnr4 is the blank slot and has no row.
-        If numEnr >= 0 And numEnr < nbEnr4 Then
+        If numEnr >= 0 And numEnr < nbEnr4 AndAlso table4.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est modifié dans la table
             '--------------------------------------------
@@ -536,7 +536,7 @@ Partial Public Class Form1
         numEnr = Val(txtNumEnr4.Text)
         ' A deleted loaded row stays in Rows until the save, so later indexes and nbEnr4 remain
         ' valid.
-        If numEnr >= 0 And numEnr < nbEnr4 Then
+        If numEnr >= 0 And numEnr < nbEnr4 AndAlso table4.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est effacé dans le dataset
             '--------------------------------------------
@@ -585,7 +585,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr4.Text) + 1
+        num = CInt(Val(txtNumEnr4.Text)) + 1
 
         ' Rows are at 0 to nbEnr4 - 1 and the blank slot is at nbEnr4. Beyond that, pressing does
         ' nothing.
@@ -595,9 +595,9 @@ Partial Public Class Form1
             'vers le suivant         
             num1 = Val(txtNumEnr4.Text) + 1
             '-------------------------------------------------
-            txtNumEnr4.Text = CStr(CInt(txtNumEnr4.Text) + 1)
+            txtNumEnr4.Text = CStr(CInt(Val(txtNumEnr4.Text)) + 1)
             '-------------------------------------------------
-            If num1 >= 0 And num1 < nbEnr4 Then
+            If num1 >= 0 And num1 < nbEnr4 AndAlso table4.Rows(num1).RowState <> DataRowState.Deleted Then
                 '#############################################################
                 'Correction 1
                 '#############################################################
@@ -614,7 +614,7 @@ Partial Public Class Form1
             'égal au nombre d'enregistrements, il est possible
             'de naviguer vers le nouvel enregistrement
             '------------------------------------------------- 
-            txtNumEnr4.Text = CStr(CInt(txtNumEnr4.Text) + 1)
+            txtNumEnr4.Text = CStr(CInt(Val(txtNumEnr4.Text)) + 1)
             '-------------------------------------------------
 
             ' affichage dun nouvel enregsirement vide 
@@ -634,7 +634,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr4.Text) - 1
+        num = CInt(Val(txtNumEnr4.Text)) - 1
         ' At position 0 the handler changes nothing and shows no message.
         If num < 0 Then
             'lorsque le numéro d'enregistrement est 0,
@@ -645,10 +645,10 @@ Partial Public Class Form1
             'il est possible de naviguer vers le précédent          
             num1 = Val(txtNumEnr4.Text) - 1
             '-------------------------------------------------
-            txtNumEnr4.Text = CStr(CInt(txtNumEnr4.Text) - 1)
+            txtNumEnr4.Text = CStr(CInt(Val(txtNumEnr4.Text)) - 1)
             '-------------------------------------------------
 
-            If num1 >= 0 And num1 <= nbEnr4 Then
+            If num1 >= 0 And num1 < nbEnr4 AndAlso table4.Rows(num1).RowState <> DataRowState.Deleted Then
 
                 txtNumLot4.Text = table4.Rows(num1).Item("Numéro du lot")
                 txtDate4.Text = table4.Rows(num1).Item("Date désirée")
@@ -754,7 +754,7 @@ Partial Public Class Form1
         ' The choices come from table3 as last loaded. When nbEnr3 is 0 the loop does not run and
         ' the list stays empty.
         For i = 0 To nbEnr3 - 1
-            cmbLot5.Items.Add(table3.Rows(i).Item("Numéro de lot"))
+            If table3.Rows(i).RowState <> DataRowState.Deleted Then cmbLot5.Items.Add(table3.Rows(i).Item("Numéro de lot"))
         Next i
     End Sub
 
@@ -815,7 +815,7 @@ Partial Public Class Form1
 
         numEnr = Val(txtNumEnr5.Text)
         ' Strict bound: the blank slot at nbEnr5 has no row to change.
-        If numEnr >= 0 And numEnr < nbEnr5 Then
+        If numEnr >= 0 And numEnr < nbEnr5 AndAlso table5.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est modifié dans la table
             '--------------------------------------------
@@ -840,7 +840,7 @@ Partial Public Class Form1
         Dim numEnr As Integer
         numEnr = Val(txtNumEnr5.Text)
         ' Delete keeps a loaded row in Rows until the save, so later rows keep their indexes.
-        If numEnr >= 0 And numEnr < nbEnr5 Then
+        If numEnr >= 0 And numEnr < nbEnr5 AndAlso table5.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est effacé dans le dataset
             '--------------------------------------------
@@ -886,7 +886,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr5.Text) + 1
+        num = CInt(Val(txtNumEnr5.Text)) + 1
 
         ' Same scheme as butD3. For example, with 2 rows: pressing at 0 shows row 1, pressing at 1
         ' clears the fields and moves to 2, and pressing at 2 does nothing.
@@ -896,9 +896,9 @@ Partial Public Class Form1
             'vers le suivant         
             num1 = Val(txtNumEnr5.Text) + 1
             '-------------------------------------------------
-            txtNumEnr5.Text = CStr(CInt(txtNumEnr5.Text) + 1)
+            txtNumEnr5.Text = CStr(CInt(Val(txtNumEnr5.Text)) + 1)
             '-------------------------------------------------
-            If num1 >= 0 And num1 < nbEnr5 Then
+            If num1 >= 0 And num1 < nbEnr5 AndAlso table5.Rows(num1).RowState <> DataRowState.Deleted Then
                 '#############################################################
                 'Correction 1
                 '#############################################################
@@ -915,7 +915,7 @@ Partial Public Class Form1
             'égal au nombre d'enregistrements, il est possible
             'de naviguer vers le nouvel enregistrement
             '------------------------------------------------- 
-            txtNumEnr5.Text = CStr(CInt(txtNumEnr5.Text) + 1)
+            txtNumEnr5.Text = CStr(CInt(Val(txtNumEnr5.Text)) + 1)
             '-------------------------------------------------
 
             ' affichage dun nouvel enregsirement vide 
@@ -935,7 +935,7 @@ Partial Public Class Form1
 
         'Gestion des erreurs de navigation entre les enregistrements 
         '-----------------------------------------------------------
-        num = CInt(txtNumEnr5.Text) - 1
+        num = CInt(Val(txtNumEnr5.Text)) - 1
         ' At position 0 the handler does nothing.
         If num < 0 Then
             'lorsque le numéro d'enregistrement est 0,
@@ -946,10 +946,10 @@ Partial Public Class Form1
             'il est possible de naviguer vers le précédent          
             num1 = Val(txtNumEnr5.Text) - 1
             '-------------------------------------------------
-            txtNumEnr5.Text = CStr(CInt(txtNumEnr5.Text) - 1)
+            txtNumEnr5.Text = CStr(CInt(Val(txtNumEnr5.Text)) - 1)
             '-------------------------------------------------
 
-            If num1 >= 0 And num1 <= nbEnr5 Then
+            If num1 >= 0 And num1 < nbEnr5 AndAlso table5.Rows(num1).RowState <> DataRowState.Deleted Then
 
                 cmbLot5.Text = table5.Rows(num1).Item("Numéro de lot")
                 txtTemps5.Text = table5.Rows(num1).Item("Temps réel")
@@ -1047,7 +1047,7 @@ Partial Public Class Form1
         ' The choices come from table4 as last loaded. When nbEnr4 is 0 the loop does not run and
         ' the list stays empty.
         For i = 0 To nbEnr4 - 1
-            cmbLot6.Items.Add(table4.Rows(i).Item("Numéro du lot"))
+            If table4.Rows(i).RowState <> DataRowState.Deleted Then cmbLot6.Items.Add(table4.Rows(i).Item("Numéro du lot"))
         Next i
     End Sub
 
@@ -1107,7 +1107,7 @@ Partial Public Class Form1
 
         numEnr = Val(txtNumEnr6.Text)
         ' Strict bound: position nbEnr6 has no row.
-        If numEnr >= 0 And numEnr < nbEnr6 Then
+        If numEnr >= 0 And numEnr < nbEnr6 AndAlso table6.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est modifié dans la table
             '--------------------------------------------
@@ -1133,7 +1133,7 @@ Partial Public Class Form1
         numEnr = Val(txtNumEnr6.Text)
         ' A deleted loaded row remains in Rows until saved, so the indexes of the rows after it do
         ' not shift.
-        If numEnr >= 0 And numEnr < nbEnr6 Then
+        If numEnr >= 0 And numEnr < nbEnr6 AndAlso table6.Rows(numEnr).RowState <> DataRowState.Deleted Then
             'le numéro d'enregistrement est valide
             'l'enregistrement est effacé dans le dataset
             '--------------------------------------------

@@ -17,19 +17,19 @@ Partial Public Class Form1
         Dim ireel As Integer
         'Enregistrement suivant
         Dim i As Integer
-        ' CInt throws on a non-numeric position, unlike the Val call below.
-        i = CInt(txtNumEnr6.Text) + 1
+        ' Val reads a non-numeric position as 0.
+        i = CInt(Val(txtNumEnr6.Text)) + 1
         If i < nbEnr6 Then
             ireel = Val(txtNumEnr6.Text) + 1
-            txtNumEnr6.Text = CInt(txtNumEnr6.Text) + 1
-            If ireel >= 0 And ireel < nbEnr6 Then
+            txtNumEnr6.Text = CInt(Val(txtNumEnr6.Text)) + 1
+            If ireel >= 0 And ireel < nbEnr6 AndAlso table6.Rows(ireel).RowState <> DataRowState.Deleted Then
                 cmbLot6.Text = table6.Rows(ireel).Item("Numéro lot")
                 txtTemps6.Text = table6.Rows(ireel).Item("Temps réel")
             Else
                 MsgBox("Mauvais numéro d'enregistrement")
             End If
         ElseIf (i = nbEnr6) Then
-            txtNumEnr6.Text = CInt(txtNumEnr6.Text) + 1
+            txtNumEnr6.Text = CInt(Val(txtNumEnr6.Text)) + 1
             cmbLot6.Text = ""
             txtTemps6.Text = ""
         End If
@@ -39,11 +39,11 @@ Partial Public Class Form1
         Dim ireel As Integer
         'Enregistrement précédent
         Dim i As Integer
-        i = CInt(txtNumEnr6.Text) - 1
+        i = CInt(Val(txtNumEnr6.Text)) - 1
         If i >= 0 Then
             ireel = Val(txtNumEnr6.Text) - 1
-            txtNumEnr6.Text = CInt(txtNumEnr6.Text) - 1
-            If ireel >= 0 And ireel <= nbEnr6 Then
+            txtNumEnr6.Text = CInt(Val(txtNumEnr6.Text)) - 1
+            If ireel >= 0 And ireel < nbEnr6 AndAlso table6.Rows(ireel).RowState <> DataRowState.Deleted Then
                 cmbLot6.Text = table6.Rows(ireel).Item("Numéro lot")
                 txtTemps6.Text = table6.Rows(ireel).Item("Temps réel")
             Else
@@ -119,26 +119,27 @@ Partial Public Class Form1
         ' shown record.
         txtNomEnr7.Text = nbEnr7
         txtNumEnr7.Text = "0"
-        ' The first record is shown straight after the fill with no count check, so the table must
-        ' hold at least one row.
-        cmbLot7.Text = table7.Rows(0).Item("Numéro de lot")
-        cmbMeuble7.Text = table7.Rows(0).Item("Numéro de meuble")
-        txtQuan17.Text = table7.Rows(0).Item("Quantité groupe 1")
-        txtQuan27.Text = table7.Rows(0).Item("Quantité groupe 2")
-        txtQuan37.Text = table7.Rows(0).Item("Quantité groupe 3")
-        txtQuan47.Text = table7.Rows(0).Item("Quantité groupe 4")
+        ' The first record is shown straight after the fill when there is one.
+        If nbEnr7 > 0 Then
+            cmbLot7.Text = table7.Rows(0).Item("Numéro de lot")
+            cmbMeuble7.Text = table7.Rows(0).Item("Numéro de meuble")
+            txtQuan17.Text = table7.Rows(0).Item("Quantité groupe 1")
+            txtQuan27.Text = table7.Rows(0).Item("Quantité groupe 2")
+            txtQuan37.Text = table7.Rows(0).Item("Quantité groupe 3")
+            txtQuan47.Text = table7.Rows(0).Item("Quantité groupe 4")
+        End If
         'Remplir le combo avec données de la table des lots.
         cmbLot7.Items.Clear()
         Dim j As Integer
         ' Lots come from table3 and furniture from table, so those tables and nbEnr3 and nbEnr
         ' must be loaded before this runs.
         For j = 0 To nbEnr3 - 1
-            cmbLot7.Items.Add(table3.Rows(j).Item("Numéro de lot"))
+            If table3.Rows(j).RowState <> DataRowState.Deleted Then cmbLot7.Items.Add(table3.Rows(j).Item("Numéro de lot"))
         Next j
         'Remplir le combo avec données de la table des meubles.
         cmbMeuble7.Items.Clear()
         For j = 0 To nbEnr - 1
-            cmbMeuble7.Items.Add(table.Rows(j).Item("Numéro du meuble"))
+            If table.Rows(j).RowState <> DataRowState.Deleted Then cmbMeuble7.Items.Add(table.Rows(j).Item("Numéro du meuble"))
         Next j
     End Sub
 
@@ -178,7 +179,7 @@ Partial Public Class Form1
         End If
         ireel = Val(txtNumEnr7.Text)
         ' The bound is strict, so the blank slot past the last row cannot be changed.
-        If ireel >= 0 And ireel < nbEnr7 Then
+        If ireel >= 0 And ireel < nbEnr7 AndAlso table7.Rows(ireel).RowState <> DataRowState.Deleted Then
             table7.Rows(ireel).Item("Numéro de lot") = cmbLot7.Text
             table7.Rows(ireel).Item("Numéro de meuble") = cmbMeuble7.Text
             table7.Rows(ireel).Item("Quantité groupe 1") = txtQuan17.Text
@@ -193,7 +194,7 @@ Partial Public Class Form1
     Private Sub butEffacer7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butEffacer7.Click
         Dim ireel As Integer
         ireel = Val(txtNumEnr7.Text)
-        If ireel >= 0 And ireel < nbEnr7 Then
+        If ireel >= 0 And ireel < nbEnr7 AndAlso table7.Rows(ireel).RowState <> DataRowState.Deleted Then
             ' For a row loaded from the database, Delete only marks it; it leaves the database on
             ' the next save, and row indices do not shift before then.
             table7.Rows(ireel).Delete()
@@ -217,11 +218,11 @@ Partial Public Class Form1
         Dim i As Integer
         Dim ireel As Integer
         'Enregistrement suivant
-        i = CInt(txtNumEnr7.Text) + 1
+        i = CInt(Val(txtNumEnr7.Text)) + 1
         If i < nbEnr7 Then
             ireel = Val(txtNumEnr7.Text) + 1
-            txtNumEnr7.Text = CInt(txtNumEnr7.Text) + 1
-            If ireel >= 0 And ireel < nbEnr7 Then
+            txtNumEnr7.Text = CInt(Val(txtNumEnr7.Text)) + 1
+            If ireel >= 0 And ireel < nbEnr7 AndAlso table7.Rows(ireel).RowState <> DataRowState.Deleted Then
                 cmbLot7.Text = table7.Rows(ireel).Item("Numéro de lot")
                 cmbMeuble7.Text = table7.Rows(ireel).Item("Numéro de meuble")
                 txtQuan17.Text = table7.Rows(ireel).Item("Quantité groupe 1")
@@ -232,7 +233,7 @@ Partial Public Class Form1
                 MsgBox("Mauvais numéro d'enregistrement")
             End If
         ElseIf (i = nbEnr7) Then
-            txtNumEnr7.Text = CInt(txtNumEnr7.Text) + 1
+            txtNumEnr7.Text = CInt(Val(txtNumEnr7.Text)) + 1
             cmbLot7.Text = ""
             cmbMeuble7.Text = ""
             txtQuan17.Text = ""
@@ -246,11 +247,11 @@ Partial Public Class Form1
         Dim i As Integer
         Dim ireel As Integer
         'Enregistrement précédent
-        i = CInt(txtNumEnr7.Text) - 1
+        i = CInt(Val(txtNumEnr7.Text)) - 1
         If i >= 0 Then
             ireel = Val(txtNumEnr7.Text) - 1
-            txtNumEnr7.Text = CInt(txtNumEnr7.Text) - 1
-            If ireel >= 0 And ireel < nbEnr7 Then
+            txtNumEnr7.Text = CInt(Val(txtNumEnr7.Text)) - 1
+            If ireel >= 0 And ireel < nbEnr7 AndAlso table7.Rows(ireel).RowState <> DataRowState.Deleted Then
                 cmbLot7.Text = table7.Rows(ireel).Item("Numéro de lot")
                 cmbMeuble7.Text = table7.Rows(ireel).Item("Numéro de meuble")
                 txtQuan17.Text = table7.Rows(ireel).Item("Quantité groupe 1")
@@ -327,23 +328,25 @@ Partial Public Class Form1
         txtNumEnr8.Text = "0"
         ' Door lot columns are named "Numéro lot" and "Numéro meuble", not the "Numéro de" names
         ' used for lots ordinaires.
-        cmbLot8.Text = table8.Rows(0).Item("Numéro lot")
-        cmbMeuble8.Text = table8.Rows(0).Item("Numéro meuble")
-        txtQuan18.Text = table8.Rows(0).Item("Quantité groupe 1")
-        txtQuan28.Text = table8.Rows(0).Item("Quantité groupe 2")
-        txtQuan38.Text = table8.Rows(0).Item("Quantité groupe 3")
-        txtQuan48.Text = table8.Rows(0).Item("Quantité groupe 4")
+        If nbEnr8 > 0 Then
+            cmbLot8.Text = table8.Rows(0).Item("Numéro lot")
+            cmbMeuble8.Text = table8.Rows(0).Item("Numéro meuble")
+            txtQuan18.Text = table8.Rows(0).Item("Quantité groupe 1")
+            txtQuan28.Text = table8.Rows(0).Item("Quantité groupe 2")
+            txtQuan38.Text = table8.Rows(0).Item("Quantité groupe 3")
+            txtQuan48.Text = table8.Rows(0).Item("Quantité groupe 4")
+        End If
         'Remplir le combo avec données de la table des lots.
         cmbLot8.Items.Clear()
         Dim j As Integer
         ' table4 with nbEnr4 and table2 with nbEnr2 must be loaded before this runs.
         For j = 0 To nbEnr4 - 1
-            cmbLot8.Items.Add(table4.Rows(j).Item("Numéro du lot"))
+            If table4.Rows(j).RowState <> DataRowState.Deleted Then cmbLot8.Items.Add(table4.Rows(j).Item("Numéro du lot"))
         Next j
         'Remplir le combo avec données de la table des meubles.
         cmbMeuble8.Items.Clear()
         For j = 0 To nbEnr2 - 1
-            cmbMeuble8.Items.Add(table2.Rows(j).Item("Numéro du meuble"))
+            If table2.Rows(j).RowState <> DataRowState.Deleted Then cmbMeuble8.Items.Add(table2.Rows(j).Item("Numéro du meuble"))
         Next j
     End Sub
 
@@ -378,7 +381,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         ireel = Val(txtNumEnr8.Text)
-        If ireel >= 0 And ireel < nbEnr8 Then
+        If ireel >= 0 And ireel < nbEnr8 AndAlso table8.Rows(ireel).RowState <> DataRowState.Deleted Then
             table8.Rows(ireel).Item("Numéro lot") = cmbLot8.Text
             table8.Rows(ireel).Item("Numéro meuble") = cmbMeuble8.Text
             table8.Rows(ireel).Item("Quantité groupe 1") = txtQuan18.Text
@@ -393,7 +396,7 @@ Partial Public Class Form1
     Private Sub butEffacer8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butEffacer8.Click
         Dim ireel As Integer
         ireel = Val(txtNumEnr8.Text)
-        If ireel >= 0 And ireel < nbEnr8 Then
+        If ireel >= 0 And ireel < nbEnr8 AndAlso table8.Rows(ireel).RowState <> DataRowState.Deleted Then
             ' The row is marked for deletion on the next save through OleDbDataAdapter8.
             table8.Rows(ireel).Delete()
         Else

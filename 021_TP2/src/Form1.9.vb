@@ -11,19 +11,19 @@ Partial Public Class Form1
     '----------------------
     Private Sub butD8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butD8.Click
         ' Position nbEnr8 is the blank new-entry slot. With 3 rows, stepping from index 2 gives 3
-        ' and clears the fields; from 3 nothing happens. txtNumEnr8 must hold an integer, since
-        ' CInt throws otherwise.
+        ' and clears the fields; from 3 nothing happens. Text in txtNumEnr8 that is not a number
+        ' counts as 0.
         Dim intNumEnr, intTemp As Integer
         'Fini si on est à la fin
-        intTemp = CInt(txtNumEnr8.Text) + 1
+        intTemp = CInt(Val(txtNumEnr8.Text)) + 1
         'si est au milieu,...
         If intTemp < nbEnr8 Then
             ' The index is read before the next line increments the text box; swapping the two
             ' lines would skip a row.
             intNumEnr = CInt(Val(txtNumEnr8.Text) + 1)
-            txtNumEnr8.Text = CStr(CInt(txtNumEnr8.Text) + 1)
+            txtNumEnr8.Text = CStr(CInt(Val(txtNumEnr8.Text)) + 1)
             'si on n'est pas à la fin
-            If intNumEnr >= 0 And intNumEnr < nbEnr8 Then
+            If intNumEnr >= 0 And intNumEnr < nbEnr8 AndAlso table8.Rows(intNumEnr).RowState <> DataRowState.Deleted Then
                 'affichage de l'enregistrement
                 cmbLot8.Text = CStr(table8.Rows(intNumEnr).Item("Numéro lot"))
                 cmbMeuble8.Text = CStr(table8.Rows(intNumEnr).Item("Numéro meuble"))
@@ -35,7 +35,7 @@ Partial Public Class Form1
                 MsgBox("Mauvais numéro d'enregistrement")
             End If
         ElseIf intTemp = nbEnr8 Then
-            txtNumEnr8.Text = CStr(CInt(txtNumEnr8.Text) + 1)
+            txtNumEnr8.Text = CStr(CInt(Val(txtNumEnr8.Text)) + 1)
             cmbLot8.Text = ""
             cmbMeuble8.Text = ""
             txtQuan18.Text = ""
@@ -54,13 +54,13 @@ Partial Public Class Form1
         ' stored row.
         Dim intNumEnr, intTemp As Integer
         'Fini si on est au début
-        intTemp = CInt(txtNumEnr8.Text) - 1
+        intTemp = CInt(Val(txtNumEnr8.Text)) - 1
         'si on est au milieu,...
         If intTemp >= 0 Then
             intNumEnr = CInt(Val(txtNumEnr8.Text) - 1)
-            txtNumEnr8.Text = CStr(CInt(txtNumEnr8.Text) - 1)
+            txtNumEnr8.Text = CStr(CInt(Val(txtNumEnr8.Text)) - 1)
             'si on n'est pas au début
-            If intNumEnr >= 0 And intNumEnr < nbEnr8 Then
+            If intNumEnr >= 0 And intNumEnr < nbEnr8 AndAlso table8.Rows(intNumEnr).RowState <> DataRowState.Deleted Then
                 'affichage de l'enregistrement
                 cmbLot8.Text = CStr(table8.Rows(intNumEnr).Item("Numéro lot"))
                 cmbMeuble8.Text = CStr(table8.Rows(intNumEnr).Item("Numéro meuble"))

@@ -133,6 +133,9 @@ namespace CsTests
                 Assert.InRange(green / all, drame - 0.02, drame + 0.02);
                 Assert.InRange(red / all, comedie - 0.02, comedie + 0.02);
             }
+            // A month outside 0-11 draws no pie.
+            form.TextBoxMOIS.Text = "12";
+            form.Button8.PerformClick();
         }
 
         [Theory]

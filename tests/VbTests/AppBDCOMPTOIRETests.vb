@@ -106,6 +106,12 @@ Public Class AppBDCOMPTOIRETests
     <Fact>
     Public Sub Messagers_efface_record_twice_then_sauver_modif_removes_the_two_rows_selected()
         FreshDatabase()
+        Using form As New Form1()
+            ' Before loading there is no current row: nothing is deleted.
+            form.Show()
+            form.Button6.PerformClick()
+            form.Button7.PerformClick()
+        End Using
         Using form = Messagers()
             form.DataGrid2.CurrentRowIndex = 0
             form.Button7.PerformClick()

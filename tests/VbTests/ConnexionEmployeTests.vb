@@ -57,15 +57,17 @@ Public Class ConnexionEmployeTests
     End Sub
 
     <Fact>
-    Public Sub Button3_then_Button2_removes_the_current_row_and_row_0_from_the_database()
+    Public Sub Button3_then_Button2_removes_only_the_current_row_from_the_database()
         Using form = Started()
+            ' No employee loaded: nothing to delete.
+            form.Button3.PerformClick()
             form.Button1.PerformClick()
             form.DataGridView1.CurrentCell = form.DataGridView1.Rows(2).Cells(1)
             form.Button3.PerformClick()
-            Assert.Equal({"Lefèvre", "Moreau"}, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(form.NomDataGridViewTextBoxColumn.Index).Value))
+            Assert.Equal({"Dubois", "Lefèvre", "Moreau"}, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(form.NomDataGridViewTextBoxColumn.Index).Value))
             form.Button2.PerformClick()
         End Using
-        Assert.Equal({"Paul Lefèvre", "Henri Moreau"}, Stored())
+        Assert.Equal({"Sophie Dubois", "Paul Lefèvre", "Henri Moreau"}, Stored())
     End Sub
 
 End Class

@@ -19,8 +19,8 @@ Public Class PayrollTests
         Return last.PadRight(15) & vbTab & first.PadRight(15) & vbTab & phone.PadRight(15) & vbTab & payType.PadRight(15) & vbTab
     End Function
 
-    Private Shared Sub Add(form As frmPayroll, first As String, last As String, phone As String, ssn As String, payType As String, rate As String, Optional ok As Boolean = True)
-        Dialogs.RunWith(Sub() form.mnuEmpAdd.PerformClick(),
+    Private Shared Function Add(form As frmPayroll, first As String, last As String, phone As String, ssn As String, payType As String, rate As String, Optional ok As Boolean = True) As List(Of String)
+        Return Dialogs.RunWith(Sub() form.mnuEmpAdd.PerformClick(),
                         Sub(f)
                             Dim dlg = DirectCast(f, frmDialog)
                             dlg.txtFirstName.Text = first
@@ -31,7 +31,7 @@ Public Class PayrollTests
                             dlg.txtPayRate.Text = rate
                             If ok Then dlg.btnOk.PerformClick() Else dlg.btnCancel.PerformClick()
                         End Sub)
-    End Sub
+    End Function
 
     Private Shared Sub AddTwo(form As frmPayroll)
         Add(form, "Ann", "Smith", "555-1234", "123-45-6789", "Hourly", "20.00")
@@ -60,7 +60,7 @@ Public Class PayrollTests
     End Function
 
     <Fact>
-    Public Sub Add_lists_each_employee_and_keeps_the_record_while_Cancel_adds_nothing()
+    Public Sub Add_lists_each_employee_and_keeps_the_record_while_Cancel_or_a_rate_that_is_not_a_number_adds_nothing()
         Using form As New frmPayroll()
             form.Show()
             AddTwo(form)
@@ -73,6 +73,7 @@ Public Class PayrollTests
             Assert.Equal(52000D, Module1.udtEmployees(1).decPayRate)
 
             Add(form, "Cy", "Moss", "555-0000", "000-00-0000", "Hourly", "9", ok:=False)
+            Assert.Equal({"The pay rate must be a number."}, Add(form, "Di", "Ross", "555-0001", "000-00-0001", "Hourly", "ten"))
             Assert.Equal(2, form.lstEmployees.Items.Count)
             Assert.Equal(2, Module1.intEmpCntr)
             Assert.Equal(2, UBound(Module1.udtEmployees))
@@ -117,6 +118,11 @@ Public Class PayrollTests
                 Assert.Contains("Name:  Ann Smith", output.ToString())
                 Assert.Contains("GrossPay:  " & Money(950D) & "  Net Pay:  " & show.txtNetPay.Text, output.ToString())
 
+                ' Hours that are not a number are asked again.
+                show.txtHrsWorked.Text = "forty"
+                Assert.Equal({"Please input hours worked"}, Dialogs.Run(Sub() show.btnCalculatePay.PerformClick(), "40"))
+                Assert.Equal("40", show.txtHrsWorked.Text)
+
                 show.btnCancel.PerformClick()
                 Assert.False(show.Visible)
             End Using
@@ -155,6 +161,9 @@ Public Class PayrollTests
         Using form = StartIn(New frmPayroll(), folder)
             form.Show()
             AddTwo(form)
+            ' Cancel saves nothing, not even to the dialog's default name.
+            Dialogs.RunWith(Sub() form.mnuFileSaveAs.PerformClick(), Sub(f) f.Close())
+            Assert.Empty(IO.Directory.GetFiles(folder))
             Dialogs.RunWith(Sub() form.mnuFileSaveAs.PerformClick(), FileAnswer(path))
         End Using
 

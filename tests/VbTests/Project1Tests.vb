@@ -113,6 +113,9 @@ Public Class Project1Tests
             Assert.Equal(Money(2.98D), counter.txtTotalCost.Text)
             Assert.Equal(Money(0.21D), counter.txtTaxes.Text)
             Assert.Equal(Money(5.69D), counter.txtAmountDue.Text)
+            ' A second film of the same type takes that type's price again.
+            Rent(counter, "Casablanca", "Regular")
+            Assert.Equal(Money(4.97D), counter.txtTotalCost.Text)
         End Using
     End Sub
 
@@ -140,8 +143,9 @@ Public Class Project1Tests
                          counter.txtTotalCost.Text, counter.txtTaxes.Text, counter.txtAmountDue.Text})
             Assert.Empty(counter.lstDVDs.Items)
             counter.txtCustName.Text = "John Smith"
-            Rent(counter, "Jaws", "Regular")
-            Assert.Equal(Money(1.99D), counter.txtTotalCost.Text)
+            ' The type chosen before Clear can be chosen again.
+            Rent(counter, "Metropolis", "Classic")
+            Assert.Equal(Money(2.99D), counter.txtTotalCost.Text)
         End Using
     End Sub
 
@@ -190,7 +194,7 @@ Public Class Project1Tests
     End Sub
 
     <Fact>
-    Public Sub EventDriven_sums_and_counts_and_refuses_an_empty_value()
+    Public Sub EventDriven_sums_and_counts_and_refuses_an_empty_value_or_one_that_is_not_a_number()
         Using form As New frmEventDriven()
             form.Show()
             For Each value In {"7", "5"}
@@ -200,20 +204,30 @@ Public Class Project1Tests
             Assert.Equal({" 12", " 2"}, {form.txtSum.Text, form.txtNumValues.Text})
             Assert.Equal({" 7", " 5"}, Items(form.lstEntries))
             Assert.Equal({"You should enter a value."}, Dialogs.Run(Sub() form.btnCalc.PerformClick()))
+            form.txtTheValue.Text = "abc"
+            Assert.Equal({"You should enter a value."}, Dialogs.Run(Sub() form.btnCalc.PerformClick()))
             Assert.Equal(" 2", form.txtNumValues.Text)
         End Using
     End Sub
 
     <Fact>
-    Public Sub ForNext_sums_the_values_asked_and_refuses_an_empty_count()
+    Public Sub ForNext_sums_the_values_asked_and_refuses_a_count_that_is_not_a_number()
         Using form As New frmForNext()
             form.Show()
+            Assert.Equal({"Please enter number of values to be summed"}, Dialogs.Run(Sub() form.btnCalc.PerformClick()))
+            form.txtNumValues.Text = "two"
             Assert.Equal({"Please enter number of values to be summed"}, Dialogs.Run(Sub() form.btnCalc.PerformClick()))
             form.txtNumValues.Text = "2"
             Dim shown = Dialogs.Run(Sub() form.btnCalc.PerformClick(), "3", "4")
             Assert.Equal({"Enter next value", "Enter next value"}, shown)
             Assert.Equal("7", form.txtSum.Text)
             Assert.Equal({"3", "4", "Sum is  7"}, Items(form.lstEntries))
+            ' Cancel ends the entry: the values given so far are summed.
+            form.btnClear.PerformClick()
+            form.txtNumValues.Text = "3"
+            shown = Dialogs.Run(Sub() form.btnCalc.PerformClick(), "5", Nothing)
+            Assert.Equal({"Enter next value", "Enter next value"}, shown)
+            Assert.Equal({"5", "Sum is  5"}, Items(form.lstEntries))
         End Using
     End Sub
 
@@ -239,6 +253,8 @@ Public Class Project1Tests
                 form.btnLetter.PerformClick()
                 Assert.Equal(row, parts(0) & " " & parts(1) & " " & form.txtLetter.Text)
             Next
+            form.txtAverage.Text = ""
+            Assert.Equal({"Please enter the average and the absences."}, Dialogs.Run(Sub() form.btnLetter.PerformClick()))
         End Using
     End Sub
 

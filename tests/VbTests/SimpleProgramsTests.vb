@@ -54,7 +54,7 @@ Public Class SimpleProgramsTests
     End Sub
 
     <Fact>
-    Public Sub ArrayInput_with_an_empty_price_file_has_no_values_to_average()
+    Public Sub ArrayInput_with_an_empty_price_file_has_no_values_to_average_or_compare()
         Dim folder = InFreshFolder()
         IO.File.WriteAllText(IO.Path.Combine(folder, "Prices.txt"), "")
         Using form As New frmArrayInput.frmArrayInput()
@@ -62,6 +62,20 @@ Public Class SimpleProgramsTests
             Dim shown = Dialogs.Run(Sub() form.btnSumAverage.PerformClick())
             Assert.Equal({"No values to average!"}, shown)
             Assert.Equal("", form.txtSum.Text)
+            Assert.Equal({"No values to compare!"}, Dialogs.Run(Sub() form.btnMaxPrice.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrayInput_loads_a_price_file_of_more_than_26_prices()
+        Dim folder = InFreshFolder()
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "Prices.txt"), Enumerable.Range(1, 30).Select(Function(n) CStr(n)))
+        Using form As New frmArrayInput.frmArrayInput()
+            form.Show()
+            form.btnDisplay.PerformClick()
+            Assert.Equal(30, form.lstPrices.Items.Count)
+            form.btnMaxPrice.PerformClick()
+            Assert.Equal(Money(30D), form.txtMaxPrice.Text)
         End Using
     End Sub
 
@@ -103,6 +117,9 @@ Public Class SimpleProgramsTests
             form.btnDisplay.PerformClick()
             Assert.Equal({Money(7D), Money(2.75D), Money(1.5D), Money(5D)}, listed())
             Dialogs.Run(Sub() form.btnDelete.PerformClick(), "9.99")
+            ' Cancel, or text that is not a price, changes nothing.
+            Dialogs.Run(Sub() form.btnAdd.PerformClick(), "abc")
+            Dialogs.Run(Sub() form.btnDelete.PerformClick(), New String() {Nothing})
             form.btnDisplay.PerformClick()
             Assert.Equal(4, listed().Length)
             form.btnClrDisplay.PerformClick()

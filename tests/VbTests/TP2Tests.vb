@@ -96,6 +96,64 @@ Public Class TP2Tests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("", "txtNum", "txtNum=10000009|txtNom=1|txtLon=100|txtProf=200|txtHaut=300|txtFac=2")>
+    <InlineData("2", "txtNum2", "txtNum2=20000009|txtNom2=1|txtPor2=2|txtLon2=100|txtProf2=200|txtHaut2=300|txtFac2=1|txtHautP2=250|txtLonP2=90|txtNbS2=2|txtLonT2=80|txtProfT2=150")>
+    <InlineData("3", "txtNumLot", "txtDate=2007-01-31")>
+    <InlineData("4", "txtNumLot4", "txtDate4=2007-01-31")>
+    <InlineData("5", "cmbLot5", "cmbLot5=3|txtTemps5=80")>
+    <InlineData("6", "cmbLot6", "cmbLot6=3|txtTemps6=80")>
+    <InlineData("7", "cmbMeuble7", "cmbLot7=3|cmbMeuble7=10000002|txtQuan17=1|txtQuan27=2|txtQuan37=3|txtQuan47=4")>
+    <InlineData("8", "cmbMeuble8", "cmbLot8=1|cmbMeuble8=20000002|txtQuan18=1|txtQuan28=2|txtQuan38=3|txtQuan48=4")>
+    Public Sub Tab_reads_a_position_that_is_not_a_number_as_0_and_refuses_a_deleted_record_until_saved(s As String, field As String, valid As String)
+        Using form As New TP2.Form1()
+            form.Show()
+            Dim num = Ctl(form, "txtNumEnr" & s)
+            Click(form, "butD" & s)
+            Dim second = Ctl(form, field).Text
+            num.Text = "abc"
+            Click(form, "butG" & s)
+            Assert.Equal("abc", num.Text)
+            Click(form, "butD" & s)
+            Assert.Equal({"1", second}, {num.Text, Ctl(form, field).Text})
+            Click(form, "butEffacer" & s)
+            Assert.Equal({BadNumber}, Dialogs.Run(Sub() Click(form, "butEffacer" & s)))
+            Type(form, valid)
+            Assert.Equal({BadNumber}, Dialogs.Run(Sub() Click(form, "butModifier" & s)))
+            Click(form, "butG" & s)
+            Assert.Equal({BadNumber}, Dialogs.Run(Sub() Click(form, "butD" & s)))
+            Click(form, "butD" & s)
+            Assert.Equal({BadNumber}, Dialogs.Run(Sub() Click(form, "butG" & s)))
+            Assert.Equal("1", num.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Every_tab_opens_on_an_empty_table()
+        For Each table In {"Dimensions caisses ordinaires", "Dimensions caisses à porte", "Numéro lot caisses ordi", "Numéro lot caisses portes",
+                           "Efficacité production lots ordinaires", "Efficacité production lots portes", "Description des lots ordinaires", "Description des lots portes"}
+            Sql(Db, "DELETE FROM [" & table & "]")
+        Next
+        Using form As New TP2.Form1()
+            form.Show()
+            For Each s In {"", "2", "3", "4", "5", "6", "7", "8"}
+                Assert.Equal("0", Ctl(form, "txtNomEnr" & s).Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_furniture_or_lot_deleted_and_not_yet_saved_leaves_the_lists_of_a_description_tab_saved()
+        Using form As New TP2.Form1()
+            form.Show()
+            Click(form, "butEffacer")
+            Click(form, "butEffacer3")
+            Click(form, "butSauver7")
+            Assert.Equal({"2", "3"}, form.cmbLot7.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+            Assert.Equal({"10000002", "10000003"}, form.cmbMeuble7.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+        End Using
+    End Sub
+
     ''' <summary>Types a value at a record number past the end and presses Modifier: the input
     ''' check's message when the value is refused, else the record number's.</summary>
     Private Shared Function Check(form As Form, s As String, values As String) As String
