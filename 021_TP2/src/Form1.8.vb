@@ -163,8 +163,13 @@ Partial Public Class Form1
             rangee.Item("Quantité groupe 3") = txtQuan37.Text
             rangee.Item("Quantité groupe 4") = txtQuan47.Text
             ' The row is appended at the end of the table whatever the shown position; nbEnr7
-            ' stays as it was until loaddata7 recounts after a save.
-            table7.Rows.Add(rangee)
+            ' stays as it was until loaddata7 recounts after a save. A lot and furniture pair
+            ' already in the table is refused with the message of its constraint.
+            Try
+                table7.Rows.Add(rangee)
+            Catch
+                MsgBox(Err.Description)
+            End Try
         Else
             MsgBox("Mauvais numéro d'enregistrement")
         End If
@@ -180,12 +185,21 @@ Partial Public Class Form1
         ireel = Val(txtNumEnr7.Text)
         ' The bound is strict, so the blank slot past the last row cannot be changed.
         If ireel >= 0 And ireel < nbEnr7 AndAlso table7.Rows(ireel).RowState <> DataRowState.Deleted Then
-            table7.Rows(ireel).Item("Numéro de lot") = cmbLot7.Text
-            table7.Rows(ireel).Item("Numéro de meuble") = cmbMeuble7.Text
-            table7.Rows(ireel).Item("Quantité groupe 1") = txtQuan17.Text
-            table7.Rows(ireel).Item("Quantité groupe 2") = txtQuan27.Text
-            table7.Rows(ireel).Item("Quantité groupe 3") = txtQuan37.Text
-            table7.Rows(ireel).Item("Quantité groupe 4") = txtQuan47.Text
+            ' The row changes as a whole: a lot and furniture pair already in the table is refused
+            ' with the message of its constraint, and the row keeps its values.
+            Try
+                table7.Rows(ireel).BeginEdit()
+                table7.Rows(ireel).Item("Numéro de lot") = cmbLot7.Text
+                table7.Rows(ireel).Item("Numéro de meuble") = cmbMeuble7.Text
+                table7.Rows(ireel).Item("Quantité groupe 1") = txtQuan17.Text
+                table7.Rows(ireel).Item("Quantité groupe 2") = txtQuan27.Text
+                table7.Rows(ireel).Item("Quantité groupe 3") = txtQuan37.Text
+                table7.Rows(ireel).Item("Quantité groupe 4") = txtQuan47.Text
+                table7.Rows(ireel).EndEdit()
+            Catch
+                table7.Rows(ireel).CancelEdit()
+                MsgBox(Err.Description)
+            End Try
         Else
             MsgBox("Mauvais numéro d'enregistrement")
         End If

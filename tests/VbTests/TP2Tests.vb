@@ -154,6 +154,19 @@ Public Class TP2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Description_tab_refuses_a_lot_and_furniture_pair_already_listed()
+        Using form As New TP2.Form1()
+            form.Show()
+            Assert.Single(Dialogs.Run(Sub() Click(form, "butAjouter7")))
+            Assert.Equal(4, form.DataSet71.Description_des_lots_ordinaires.Count)
+            Click(form, "butD7")
+            form.cmbMeuble7.Text = "10000001"
+            Assert.Single(Dialogs.Run(Sub() Click(form, "butModifier7")))
+            Assert.Equal("10000002", form.DataSet71.Description_des_lots_ordinaires(1).Numéro_de_meuble)
+        End Using
+    End Sub
+
     ''' <summary>Types a value at a record number past the end and presses Modifier: the input
     ''' check's message when the value is refused, else the record number's.</summary>
     Private Shared Function Check(form As Form, s As String, values As String) As String
