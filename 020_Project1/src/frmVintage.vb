@@ -83,7 +83,8 @@ Friend Class frmVintage
 
 
                 txtDVDName.Text = ""
-                ' With no type selected, choosing the same type again for the next film sets the price.
+                ' With no type selected, choosing the same type again for the next film sets the
+                ' price.
                 lstTypes.SelectedIndex = -1
                 txtDVDPrice.Text = ""
                 Dim i As Integer
