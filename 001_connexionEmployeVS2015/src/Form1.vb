@@ -52,10 +52,6 @@ Public Class Form1
         'Suppression de la ligne sélectionné du DataGridView 
         ' Under Mono Rows.Remove takes a bound row off the grid only: its DataRowView is deleted.
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
-        'Création de la variable d'instance de type de la table DataTable 
-        Dim table As COMPTOIRDataSet.EmployésDataTable
-        'Récupération de la Table Employé 
-        table = Me.COMPTOIRDataSet.Employés
 
     End Sub
 
@@ -63,11 +59,6 @@ Public Class Form1
     ''' The new first name stays in memory until Button2 saves it.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        'Création de la variable d'instance de type de la table DataTable 
-        Dim table As COMPTOIRDataSet.EmployésDataTable
-        'Récupération de la Table Employé 
-        table = Me.COMPTOIRDataSet.Employés
-
         'Modification du Prenom dans la ligne sélectionné du DataGridView 
 
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView)("Prénom") = "Ben"
