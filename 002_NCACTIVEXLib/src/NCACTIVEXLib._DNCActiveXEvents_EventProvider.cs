@@ -37,9 +37,8 @@ namespace NCACTIVEXLib
                 70, 
                 175
             });
-            Guid interfaceId = eventsInterfaceId;
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref interfaceId, out connectionPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)connectionPoint;
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref eventsInterfaceId, out connectionPoint);
+            this.m_ConnectionPoint = connectionPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
         
