@@ -55,14 +55,14 @@ namespace NCACTIVEXLib
             }
             // Each handler gets its own Advise and cookie. Adding the same delegate twice makes
             // two sinks, and it is then called twice per event.
-            _DNCActiveXEvents_SinkHelper _DNCActiveXEvents_SinkHelper = new _DNCActiveXEvents_SinkHelper();
+            _DNCActiveXEvents_SinkHelper sink = new _DNCActiveXEvents_SinkHelper();
             int dwCookie = 0;
-            this.m_ConnectionPoint.Advise(_DNCActiveXEvents_SinkHelper, out dwCookie);
-            _DNCActiveXEvents_SinkHelper.m_dwCookie = dwCookie;
+            this.m_ConnectionPoint.Advise(sink, out dwCookie);
+            sink.m_dwCookie = dwCookie;
             // The delegate is set after Advise returns. An event raised during Advise reaches a
             // sink whose delegate is still null, and that event is lost.
-            _DNCActiveXEvents_SinkHelper.m_DoFrameRateDelegate = handler;
-            this.m_aEventSinkHelpers.Add(_DNCActiveXEvents_SinkHelper);
+            sink.m_DoFrameRateDelegate = handler;
+            this.m_aEventSinkHelpers.Add(sink);
         }
         
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -77,11 +77,11 @@ namespace NCACTIVEXLib
             int count = this.m_aEventSinkHelpers.Count;
             for (int i = 0; i < count; i++)
             {
-                _DNCActiveXEvents_SinkHelper _DNCActiveXEvents_SinkHelper = (_DNCActiveXEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-                if (_DNCActiveXEvents_SinkHelper.m_DoFrameRateDelegate != null && _DNCActiveXEvents_SinkHelper.m_DoFrameRateDelegate.Equals(handler))
+                _DNCActiveXEvents_SinkHelper sink = (_DNCActiveXEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                if (sink.m_DoFrameRateDelegate != null && sink.m_DoFrameRateDelegate.Equals(handler))
                 {
                     this.m_aEventSinkHelpers.RemoveAt(i);
-                    this.m_ConnectionPoint.Unadvise(_DNCActiveXEvents_SinkHelper.m_dwCookie);
+                    this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                     // When the last sink goes, the connection point and list are cleared. The next
                     // add then calls Init again.
                     if (count <= 1)
