@@ -88,7 +88,6 @@ namespace NCACTIVEXLib
                     {
                         this.m_ConnectionPoint = null;
                         this.m_aEventSinkHelpers = null;
-                        break;
                     }
                     break;
                 }

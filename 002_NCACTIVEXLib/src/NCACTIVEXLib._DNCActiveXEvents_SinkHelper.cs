@@ -23,9 +23,7 @@ namespace NCACTIVEXLib
             if (this.m_DoFrameRateDelegate != null)
             {
                 this.m_DoFrameRateDelegate(frameRate);
-                return;
             }
-            return;
         }
         
         internal _DNCActiveXEvents_SinkHelper()
