@@ -40,21 +40,21 @@ Public Class Form1
         gr.TranslateTransform(25, -50)
 
         ' Dessine une ellipse
-        Dim pinceau As New Pen(Color.Red)
-        gr.DrawEllipse(pinceau, 50, 50, 75, 45)
+        Dim crayon As New Pen(Color.Red)
+        gr.DrawEllipse(crayon, 50, 50, 75, 45)
 
         'Colorie un rectangle
-        Dim crayon As New SolidBrush(Color.Blue)
-        gr.FillRectangle(crayon, 170, 50, 65, 85)
+        Dim pinceau As New SolidBrush(Color.Blue)
+        gr.FillRectangle(pinceau, 170, 50, 65, 85)
 
         'Affiche du texte dans une police particulière
         Dim polignol As New Font("Times", 25)
-        gr.DrawString("Cours PRO-1024.", polignol, crayon, 25, 150)
+        gr.DrawString("Cours PRO-1024.", polignol, pinceau, 25, 150)
 
         ' Libère les resources
         polignol.Dispose()
-        crayon.Dispose()
         pinceau.Dispose()
+        crayon.Dispose()
         gr.Dispose()
     End Sub
 
