@@ -48,11 +48,11 @@ Public Class Form1
         gr.FillRectangle(pinceau, 170, 50, 65, 85)
 
         'Affiche du texte dans une police particulière
-        Dim polignol As New Font("Times", 25)
-        gr.DrawString("Cours PRO-1024.", polignol, pinceau, 25, 150)
+        Dim police As New Font("Times", 25)
+        gr.DrawString("Cours PRO-1024.", police, pinceau, 25, 150)
 
         ' Libère les resources
-        polignol.Dispose()
+        police.Dispose()
         pinceau.Dispose()
         crayon.Dispose()
         gr.Dispose()
