@@ -101,8 +101,7 @@ Partial Public Class frmPayroll
 
         dlgAdd.ShowDialog()
 
-        ' A value of 1 is DialogResult.OK.
-        If dlgAdd.DialogResult = 1 Then
+        If dlgAdd.DialogResult = DialogResult.OK Then
             ' A pay rate that is not a number adds no employee, to the list or to the array.
             If Not IsNumeric(dlgAdd.txtPayRate.Text) Then
                 MsgBox("The pay rate must be a number.")
