@@ -19,38 +19,38 @@ Partial Public Class Form1
     ''' independent windows and the menu stays usable.
     ''' </summary>
     Private Sub ouvrircalib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrircalib.Click
-        Dim ouvrircalib As Form2 = New Form2
-        ouvrircalib.Show()
+        Dim frm As Form2 = New Form2
+        frm.Show()
     End Sub
 
     Private Sub ouvrircom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrircom.Click
-        Dim ouvrircom As Form4 = New Form4
-        ouvrircom.Show()
+        Dim frm As Form4 = New Form4
+        frm.Show()
     End Sub
 
 
     Private Sub ouvrirdetcom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrirdetcom.Click
-        Dim ouvrirdetcom As Form5 = New Form5
-        ouvrirdetcom.Show()
+        Dim frm As Form5 = New Form5
+        frm.Show()
     End Sub
 
     Private Sub ouvrirprod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrirprod.Click
-        Dim ouvrirprod As Form6 = New Form6
-        ouvrirprod.Show()
+        Dim frm As Form6 = New Form6
+        frm.Show()
     End Sub
     Private Sub ouvrirven_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrirven.Click
-        Dim ouvrirven As Form8 = New Form8
-        ouvrirven.Show()
+        Dim frm As Form8 = New Form8
+        frm.Show()
     End Sub
 
     Private Sub ouvrirclient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrirclient.Click
-        Dim ouvrirclient As Form3 = New Form3
-        ouvrirclient.Show()
+        Dim frm As Form3 = New Form3
+        frm.Show()
     End Sub
 
     Private Sub ouvrirprodcal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvrirprodcal.Click
-        Dim ouvrirprodcal As Form7 = New Form7
-        ouvrirprodcal.Show()
+        Dim frm As Form7 = New Form7
+        frm.Show()
     End Sub
 
     ''' <summary>
@@ -62,24 +62,22 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Inside this handler the local Form9 variable hides the Button1 field, so Button1 here
-        ' never refers to the button.
-        Dim Button1 As Form9 = New Form9
-        Button1.Show()
+        Dim frm As Form9 = New Form9
+        frm.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim Button2 As Form10 = New Form10
-        Button2.Show()
+        Dim frm As Form10 = New Form10
+        frm.Show()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim Button3 As Form11 = New Form11
-        Button3.Show()
+        Dim frm As Form11 = New Form11
+        frm.Show()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim Button4 As Form12 = New Form12
-        Button4.Show()
+        Dim frm As Form12 = New Form12
+        frm.Show()
     End Sub
 End Class
