@@ -39,11 +39,11 @@ namespace TP2
         /// </summary>
         protected DataSet3(SerializationInfo info, StreamingContext context)
         {
-            string version = StringType.FromObject(info.GetValue("XmlSchema", typeof(string)));
-            if (version is not null)
+            string schema = StringType.FromObject(info.GetValue("XmlSchema", typeof(string)));
+            if (schema is not null)
             {
                 DataSet dataSet = new DataSet();
-                dataSet.ReadXmlSchema(new XmlTextReader(new StringReader(version)));
+                dataSet.ReadXmlSchema(new XmlTextReader(new StringReader(schema)));
                 // A typed table is added only when the schema names this table. If the name
                 // differs, Merge still adds the table as a plain DataTable, and the typed property
                 // then stays null.
@@ -81,8 +81,7 @@ namespace TP2
         {
             get
             {
-                Numéro_lot_caisses_ordiDataTable result = tableNuméro_lot_caisses_ordi;
-                return result;
+                return tableNuméro_lot_caisses_ordi;
             }
         }
 
@@ -95,8 +94,7 @@ namespace TP2
         {
             DataSet3 cln = (DataSet3)base.Clone();
             cln.InitVars();
-            DataSet result = cln;
-            return result;
+            return cln;
         }
 
         /// <summary>
@@ -105,14 +103,12 @@ namespace TP2
         /// </summary>
         protected override bool ShouldSerializeTables()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         protected override bool ShouldSerializeRelations()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         /// <summary>
@@ -142,12 +138,10 @@ namespace TP2
         /// </summary>
         protected override XmlSchema GetSchemaSerializable()
         {
-            XmlSchema result;
             MemoryStream stream = new MemoryStream();
             WriteXmlSchema(new XmlTextWriter(stream, null));
             stream.Position = 0L;
-            result = XmlSchema.Read(new XmlTextReader(stream), null);
-            return result;
+            return XmlSchema.Read(new XmlTextReader(stream), null);
         }
 
         /// <summary>
@@ -177,8 +171,7 @@ namespace TP2
 
         private bool ShouldSerializeNuméro_lot_caisses_ordi()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         /// <summary>
@@ -285,8 +278,7 @@ namespace TP2
             {
                 get
                 {
-                    int result = Rows.Count;
-                    return result;
+                    return Rows.Count;
                 }
             }
 
@@ -294,8 +286,7 @@ namespace TP2
             {
                 get
                 {
-                    DataColumn result = columnDate_désirée;
-                    return result;
+                    return columnDate_désirée;
                 }
             }
 
@@ -303,8 +294,7 @@ namespace TP2
             {
                 get
                 {
-                    DataColumn result = columnNuméro_de_lot;
-                    return result;
+                    return columnNuméro_de_lot;
                 }
             }
 
@@ -312,8 +302,7 @@ namespace TP2
             {
                 get
                 {
-                    Numéro_lot_caisses_ordiRow result = (Numéro_lot_caisses_ordiRow)Rows[index];
-                    return result;
+                    return (Numéro_lot_caisses_ordiRow)Rows[index];
                 }
             }
 
@@ -324,7 +313,6 @@ namespace TP2
 
             public Numéro_lot_caisses_ordiRow AddNuméro_lot_caisses_ordiRow(DateTime Date_désirée)
             {
-                Numéro_lot_caisses_ordiRow result;
                 // NewRow returns the typed row through NewRowFromBuilder, which makes this cast
                 // valid.
                 Numéro_lot_caisses_ordiRow row = (Numéro_lot_caisses_ordiRow)NewRow();
@@ -337,8 +325,7 @@ namespace TP2
                     null
                 };
                 Rows.Add(row);
-                result = row;
-                return result;
+                return row;
             }
 
             /// <summary>
@@ -347,25 +334,22 @@ namespace TP2
             /// </summary>
             public Numéro_lot_caisses_ordiRow FindByNuméro_de_lot(int Numéro_de_lot)
             {
-                Numéro_lot_caisses_ordiRow result = (Numéro_lot_caisses_ordiRow)Rows.Find(new object[]
+                return (Numéro_lot_caisses_ordiRow)Rows.Find(new object[]
                 {
                     Numéro_de_lot
                 });
-                return result;
             }
 
             public IEnumerator GetEnumerator()
             {
-                IEnumerator result = Rows.GetEnumerator();
-                return result;
+                return Rows.GetEnumerator();
             }
 
             public override DataTable Clone()
             {
                 Numéro_lot_caisses_ordiDataTable cln = (Numéro_lot_caisses_ordiDataTable)base.Clone();
                 cln.InitVars();
-                DataTable result = cln;
-                return result;
+                return cln;
             }
 
             /// <summary>
@@ -374,8 +358,7 @@ namespace TP2
             /// </summary>
             protected override DataTable CreateInstance()
             {
-                DataTable result = new Numéro_lot_caisses_ordiDataTable();
-                return result;
+                return new Numéro_lot_caisses_ordiDataTable();
             }
 
             /// <summary>
@@ -406,20 +389,17 @@ namespace TP2
 
             public Numéro_lot_caisses_ordiRow NewNuméro_lot_caisses_ordiRow()
             {
-                Numéro_lot_caisses_ordiRow result = (Numéro_lot_caisses_ordiRow)NewRow();
-                return result;
+                return (Numéro_lot_caisses_ordiRow)NewRow();
             }
 
             protected override DataRow NewRowFromBuilder(DataRowBuilder builder)
             {
-                DataRow result = new Numéro_lot_caisses_ordiRow(builder);
-                return result;
+                return new Numéro_lot_caisses_ordiRow(builder);
             }
 
             protected override Type GetRowType()
             {
-                Type result = typeof(Numéro_lot_caisses_ordiRow);
-                return result;
+                return typeof(Numéro_lot_caisses_ordiRow);
             }
 
             /// <summary>
@@ -429,28 +409,28 @@ namespace TP2
             protected override void OnRowChanged(DataRowChangeEventArgs e)
             {
                 base.OnRowChanged(e);
-                if (Numéro_lot_caisses_ordiRowChangedEvent is not null && Numéro_lot_caisses_ordiRowChangedEvent is not null)
+                if (Numéro_lot_caisses_ordiRowChangedEvent is not null)
                     Numéro_lot_caisses_ordiRowChangedEvent(this, new Numéro_lot_caisses_ordiRowChangeEvent((Numéro_lot_caisses_ordiRow)e.Row, e.Action));
             }
 
             protected override void OnRowChanging(DataRowChangeEventArgs e)
             {
                 base.OnRowChanging(e);
-                if (Numéro_lot_caisses_ordiRowChangingEvent is not null && Numéro_lot_caisses_ordiRowChangingEvent is not null)
+                if (Numéro_lot_caisses_ordiRowChangingEvent is not null)
                     Numéro_lot_caisses_ordiRowChangingEvent(this, new Numéro_lot_caisses_ordiRowChangeEvent((Numéro_lot_caisses_ordiRow)e.Row, e.Action));
             }
 
             protected override void OnRowDeleted(DataRowChangeEventArgs e)
             {
                 base.OnRowDeleted(e);
-                if (Numéro_lot_caisses_ordiRowDeletedEvent is not null && Numéro_lot_caisses_ordiRowDeletedEvent is not null)
+                if (Numéro_lot_caisses_ordiRowDeletedEvent is not null)
                     Numéro_lot_caisses_ordiRowDeletedEvent(this, new Numéro_lot_caisses_ordiRowChangeEvent((Numéro_lot_caisses_ordiRow)e.Row, e.Action));
             }
 
             protected override void OnRowDeleting(DataRowChangeEventArgs e)
             {
                 base.OnRowDeleting(e);
-                if (Numéro_lot_caisses_ordiRowDeletingEvent is not null && Numéro_lot_caisses_ordiRowDeletingEvent is not null)
+                if (Numéro_lot_caisses_ordiRowDeletingEvent is not null)
                     Numéro_lot_caisses_ordiRowDeletingEvent(this, new Numéro_lot_caisses_ordiRowChangeEvent((Numéro_lot_caisses_ordiRow)e.Row, e.Action));
             }
 
@@ -478,20 +458,16 @@ namespace TP2
             {
                 get
                 {
-                    DateTime result;
                     try
                     {
                         // A DBNull date fails the conversion, and that failure is rethrown as
                         // StrongTypingException. Call IsDate_désiréeNull first to avoid it.
-                        result = DateType.FromObject(this[tableNuméro_lot_caisses_ordi.Date_désiréeColumn]);
+                        return DateType.FromObject(this[tableNuméro_lot_caisses_ordi.Date_désiréeColumn]);
                     }
                     catch (InvalidCastException e)
                     {
-                        ProjectData.SetProjectError(e);
-                        InvalidCastException ex = e;
-                        throw new StrongTypingException("Cannot get value because it is DBNull.", ex);
+                        throw new StrongTypingException("Cannot get value because it is DBNull.", e);
                     }
-                    return result;
                 }
                 set
                 {
@@ -506,8 +482,7 @@ namespace TP2
                     // There is no DBNull handling here, so a null value throws the conversion's
                     // own exception. The AllowDBNull false setting on this column normally
                     // prevents a null.
-                    int result = IntegerType.FromObject(this[tableNuméro_lot_caisses_ordi.Numéro_de_lotColumn]);
-                    return result;
+                    return IntegerType.FromObject(this[tableNuméro_lot_caisses_ordi.Numéro_de_lotColumn]);
                 }
                 set
                 {
@@ -517,13 +492,12 @@ namespace TP2
 
             public bool IsDate_désiréeNull()
             {
-                bool result = IsNull(tableNuméro_lot_caisses_ordi.Date_désiréeColumn);
-                return result;
+                return IsNull(tableNuméro_lot_caisses_ordi.Date_désiréeColumn);
             }
 
             public void SetDate_désiréeNull()
             {
-                this[tableNuméro_lot_caisses_ordi.Date_désiréeColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+                this[tableNuméro_lot_caisses_ordi.Date_désiréeColumn] = Convert.DBNull;
             }
         }
 
@@ -545,8 +519,7 @@ namespace TP2
             {
                 get
                 {
-                    Numéro_lot_caisses_ordiRow result = eventRow;
-                    return result;
+                    return eventRow;
                 }
             }
 
@@ -554,8 +527,7 @@ namespace TP2
             {
                 get
                 {
-                    DataRowAction result = eventAction;
-                    return result;
+                    return eventAction;
                 }
             }
         }
