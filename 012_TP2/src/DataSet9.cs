@@ -136,8 +136,7 @@ namespace TP2
 			{
 				get
 				{
-					int result = base.Rows.Count;
-					return result;
+					return base.Rows.Count;
 				}
 			}
 
@@ -145,8 +144,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = columnFacteur_de_correction;
-					return result;
+					return columnFacteur_de_correction;
 				}
 			}
 
@@ -154,8 +152,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = columnHauteur;
-					return result;
+					return columnHauteur;
 				}
 			}
 
@@ -163,8 +160,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = columnLongueur;
-					return result;
+					return columnLongueur;
 				}
 			}
 
@@ -172,8 +168,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = columnNuméro_du_meuble;
-					return result;
+					return columnNuméro_du_meuble;
 				}
 			}
 
@@ -181,8 +176,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = columnProfondeur;
-					return result;
+					return columnProfondeur;
 				}
 			}
 
@@ -190,8 +184,7 @@ namespace TP2
 			{
 				get
 				{
-					DataColumn result = column_SurfaceExt__m2_;
-					return result;
+					return column_SurfaceExt__m2_;
 				}
 			}
 
@@ -199,8 +192,7 @@ namespace TP2
 			{
 				get
 				{
-					Calcul_surface_caisses_ordinairesRow result = (Calcul_surface_caisses_ordinairesRow)base.Rows[index];
-					return result;
+					return (Calcul_surface_caisses_ordinairesRow)base.Rows[index];
 				}
 			}
 
@@ -216,9 +208,8 @@ namespace TP2
 			/// </summary>
 			public Calcul_surface_caisses_ordinairesRow AddCalcul_surface_caisses_ordinairesRow(decimal Facteur_de_correction, int Hauteur, int Longueur, string Numéro_du_meuble, int Profondeur, decimal _SurfaceExt__m2_)
 			{
-				Calcul_surface_caisses_ordinairesRow result;
 				Calcul_surface_caisses_ordinairesRow calcul_surface_caisses_ordinairesRow = (Calcul_surface_caisses_ordinairesRow)NewRow();
-				object[] itemArray = new object[6]
+				calcul_surface_caisses_ordinairesRow.ItemArray = new object[6]
 				{
 					Facteur_de_correction,
 					Hauteur,
@@ -227,10 +218,8 @@ namespace TP2
 					Profondeur,
 					_SurfaceExt__m2_
 				};
-				calcul_surface_caisses_ordinairesRow.ItemArray = itemArray;
 				base.Rows.Add(calcul_surface_caisses_ordinairesRow);
-				result = calcul_surface_caisses_ordinairesRow;
-				return result;
+				return calcul_surface_caisses_ordinairesRow;
 			}
 
 			/// <summary>
@@ -239,17 +228,15 @@ namespace TP2
 			/// </summary>
 			public Calcul_surface_caisses_ordinairesRow FindByNuméro_du_meuble(string Numéro_du_meuble)
 			{
-				Calcul_surface_caisses_ordinairesRow result = (Calcul_surface_caisses_ordinairesRow)base.Rows.Find(new object[1]
+				return (Calcul_surface_caisses_ordinairesRow)base.Rows.Find(new object[1]
 				{
 					Numéro_du_meuble
 				});
-				return result;
 			}
 
 			public System.Collections.IEnumerator GetEnumerator()
 			{
-				System.Collections.IEnumerator result = base.Rows.GetEnumerator();
-				return result;
+				return base.Rows.GetEnumerator();
 			}
 
 			/// <summary>
@@ -261,14 +248,12 @@ namespace TP2
 			{
 				Calcul_surface_caisses_ordinairesDataTable calcul_surface_caisses_ordinairesDataTable = (Calcul_surface_caisses_ordinairesDataTable)base.Clone();
 				calcul_surface_caisses_ordinairesDataTable.InitVars();
-				DataTable result = calcul_surface_caisses_ordinairesDataTable;
-				return result;
+				return calcul_surface_caisses_ordinairesDataTable;
 			}
 
 			protected override DataTable CreateInstance()
 			{
-				DataTable result = new Calcul_surface_caisses_ordinairesDataTable();
-				return result;
+				return new Calcul_surface_caisses_ordinairesDataTable();
 			}
 
 			internal void InitVars()
@@ -317,20 +302,17 @@ namespace TP2
 
 			public Calcul_surface_caisses_ordinairesRow NewCalcul_surface_caisses_ordinairesRow()
 			{
-				Calcul_surface_caisses_ordinairesRow result = (Calcul_surface_caisses_ordinairesRow)NewRow();
-				return result;
+				return (Calcul_surface_caisses_ordinairesRow)NewRow();
 			}
 
 			protected override DataRow NewRowFromBuilder(DataRowBuilder builder)
 			{
-				DataRow result = new Calcul_surface_caisses_ordinairesRow(builder);
-				return result;
+				return new Calcul_surface_caisses_ordinairesRow(builder);
 			}
 
 			protected override Type GetRowType()
 			{
-				Type result = typeof(Calcul_surface_caisses_ordinairesRow);
-				return result;
+				return typeof(Calcul_surface_caisses_ordinairesRow);
 			}
 
 			/// <summary>
@@ -340,7 +322,7 @@ namespace TP2
 			protected override void OnRowChanged(DataRowChangeEventArgs e)
 			{
 				base.OnRowChanged(e);
-				if (this.Calcul_surface_caisses_ordinairesRowChangedEvent != null && this.Calcul_surface_caisses_ordinairesRowChangedEvent != null)
+				if (this.Calcul_surface_caisses_ordinairesRowChangedEvent != null)
 				{
 					this.Calcul_surface_caisses_ordinairesRowChangedEvent(this, new Calcul_surface_caisses_ordinairesRowChangeEvent((Calcul_surface_caisses_ordinairesRow)e.Row, e.Action));
 				}
@@ -349,7 +331,7 @@ namespace TP2
 			protected override void OnRowChanging(DataRowChangeEventArgs e)
 			{
 				base.OnRowChanging(e);
-				if (this.Calcul_surface_caisses_ordinairesRowChangingEvent != null && this.Calcul_surface_caisses_ordinairesRowChangingEvent != null)
+				if (this.Calcul_surface_caisses_ordinairesRowChangingEvent != null)
 				{
 					this.Calcul_surface_caisses_ordinairesRowChangingEvent(this, new Calcul_surface_caisses_ordinairesRowChangeEvent((Calcul_surface_caisses_ordinairesRow)e.Row, e.Action));
 				}
@@ -358,7 +340,7 @@ namespace TP2
 			protected override void OnRowDeleted(DataRowChangeEventArgs e)
 			{
 				base.OnRowDeleted(e);
-				if (this.Calcul_surface_caisses_ordinairesRowDeletedEvent != null && this.Calcul_surface_caisses_ordinairesRowDeletedEvent != null)
+				if (this.Calcul_surface_caisses_ordinairesRowDeletedEvent != null)
 				{
 					this.Calcul_surface_caisses_ordinairesRowDeletedEvent(this, new Calcul_surface_caisses_ordinairesRowChangeEvent((Calcul_surface_caisses_ordinairesRow)e.Row, e.Action));
 				}
@@ -367,7 +349,7 @@ namespace TP2
 			protected override void OnRowDeleting(DataRowChangeEventArgs e)
 			{
 				base.OnRowDeleting(e);
-				if (this.Calcul_surface_caisses_ordinairesRowDeletingEvent != null && this.Calcul_surface_caisses_ordinairesRowDeletingEvent != null)
+				if (this.Calcul_surface_caisses_ordinairesRowDeletingEvent != null)
 				{
 					this.Calcul_surface_caisses_ordinairesRowDeletingEvent(this, new Calcul_surface_caisses_ordinairesRowChangeEvent((Calcul_surface_caisses_ordinairesRow)e.Row, e.Action));
 				}
@@ -392,16 +374,12 @@ namespace TP2
 			{
 				get
 				{
-					decimal result;
 					try
 					{
-						result = Conversions.ToDecimal(this[tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn]);
-						return result;
+						return Conversions.ToDecimal(this[tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn]);
 					}
-					catch (InvalidCastException ex)
+					catch (InvalidCastException innerException)
 					{
-						ProjectData.SetProjectError(ex);
-						InvalidCastException innerException = ex;
 						throw new StrongTypingException("Cannot get value because it is DBNull.", innerException);
 					}
 				}
@@ -415,16 +393,12 @@ namespace TP2
 			{
 				get
 				{
-					int result;
 					try
 					{
-						result = Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.HauteurColumn]);
-						return result;
+						return Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.HauteurColumn]);
 					}
-					catch (InvalidCastException ex)
+					catch (InvalidCastException innerException)
 					{
-						ProjectData.SetProjectError(ex);
-						InvalidCastException innerException = ex;
 						throw new StrongTypingException("Cannot get value because it is DBNull.", innerException);
 					}
 				}
@@ -438,16 +412,12 @@ namespace TP2
 			{
 				get
 				{
-					int result;
 					try
 					{
-						result = Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.LongueurColumn]);
-						return result;
+						return Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.LongueurColumn]);
 					}
-					catch (InvalidCastException ex)
+					catch (InvalidCastException innerException)
 					{
-						ProjectData.SetProjectError(ex);
-						InvalidCastException innerException = ex;
 						throw new StrongTypingException("Cannot get value because it is DBNull.", innerException);
 					}
 				}
@@ -464,8 +434,7 @@ namespace TP2
 			{
 				get
 				{
-					string result = Conversions.ToString(this[tableCalcul_surface_caisses_ordinaires.Numéro_du_meubleColumn]);
-					return result;
+					return Conversions.ToString(this[tableCalcul_surface_caisses_ordinaires.Numéro_du_meubleColumn]);
 				}
 				set
 				{
@@ -477,16 +446,12 @@ namespace TP2
 			{
 				get
 				{
-					int result;
 					try
 					{
-						result = Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.ProfondeurColumn]);
-						return result;
+						return Conversions.ToInteger(this[tableCalcul_surface_caisses_ordinaires.ProfondeurColumn]);
 					}
-					catch (InvalidCastException ex)
+					catch (InvalidCastException innerException)
 					{
-						ProjectData.SetProjectError(ex);
-						InvalidCastException innerException = ex;
 						throw new StrongTypingException("Cannot get value because it is DBNull.", innerException);
 					}
 				}
@@ -500,16 +465,12 @@ namespace TP2
 			{
 				get
 				{
-					decimal result;
 					try
 					{
-						result = Conversions.ToDecimal(this[tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column]);
-						return result;
+						return Conversions.ToDecimal(this[tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column]);
 					}
-					catch (InvalidCastException ex)
+					catch (InvalidCastException innerException)
 					{
-						ProjectData.SetProjectError(ex);
-						InvalidCastException innerException = ex;
 						throw new StrongTypingException("Cannot get value because it is DBNull.", innerException);
 					}
 				}
@@ -527,52 +488,47 @@ namespace TP2
 
 			public bool IsFacteur_de_correctionNull()
 			{
-				bool result = IsNull(tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn);
-				return result;
+				return IsNull(tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn);
 			}
 
 			public void SetFacteur_de_correctionNull()
 			{
-				this[tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+				this[tableCalcul_surface_caisses_ordinaires.Facteur_de_correctionColumn] = Convert.DBNull;
 			}
 
 			public bool IsHauteurNull()
 			{
-				bool result = IsNull(tableCalcul_surface_caisses_ordinaires.HauteurColumn);
-				return result;
+				return IsNull(tableCalcul_surface_caisses_ordinaires.HauteurColumn);
 			}
 
 			public void SetHauteurNull()
 			{
-				this[tableCalcul_surface_caisses_ordinaires.HauteurColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+				this[tableCalcul_surface_caisses_ordinaires.HauteurColumn] = Convert.DBNull;
 			}
 
 			public bool IsLongueurNull()
 			{
-				bool result = IsNull(tableCalcul_surface_caisses_ordinaires.LongueurColumn);
-				return result;
+				return IsNull(tableCalcul_surface_caisses_ordinaires.LongueurColumn);
 			}
 
 			public void SetLongueurNull()
 			{
-				this[tableCalcul_surface_caisses_ordinaires.LongueurColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+				this[tableCalcul_surface_caisses_ordinaires.LongueurColumn] = Convert.DBNull;
 			}
 
 			public bool IsProfondeurNull()
 			{
-				bool result = IsNull(tableCalcul_surface_caisses_ordinaires.ProfondeurColumn);
-				return result;
+				return IsNull(tableCalcul_surface_caisses_ordinaires.ProfondeurColumn);
 			}
 
 			public void SetProfondeurNull()
 			{
-				this[tableCalcul_surface_caisses_ordinaires.ProfondeurColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+				this[tableCalcul_surface_caisses_ordinaires.ProfondeurColumn] = Convert.DBNull;
 			}
 
 			public bool Is_SurfaceExt__m2_Null()
 			{
-				bool result = IsNull(tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column);
-				return result;
+				return IsNull(tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column);
 			}
 
 			/// <summary>
@@ -580,7 +536,7 @@ namespace TP2
 			/// </summary>
 			public void Set_SurfaceExt__m2_Null()
 			{
-				this[tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+				this[tableCalcul_surface_caisses_ordinaires._SurfaceExt__m2_Column] = Convert.DBNull;
 			}
 		}
 
@@ -595,8 +551,7 @@ namespace TP2
 			{
 				get
 				{
-					Calcul_surface_caisses_ordinairesRow result = eventRow;
-					return result;
+					return eventRow;
 				}
 			}
 
@@ -604,8 +559,7 @@ namespace TP2
 			{
 				get
 				{
-					DataRowAction result = eventAction;
-					return result;
+					return eventAction;
 				}
 			}
 
@@ -624,17 +578,16 @@ namespace TP2
 		{
 			get
 			{
-				Calcul_surface_caisses_ordinairesDataTable result = tableCalcul_surface_caisses_ordinaires;
-				return result;
+				return tableCalcul_surface_caisses_ordinaires;
 			}
 		}
 
 		public DataSet9()
 		{
 			InitClass();
-			CollectionChangeEventHandler value = SchemaChanged;
-			base.Tables.CollectionChanged += value;
-			base.Relations.CollectionChanged += value;
+			CollectionChangeEventHandler schemaChangedHandler = SchemaChanged;
+			base.Tables.CollectionChanged += schemaChangedHandler;
+			base.Relations.CollectionChanged += schemaChangedHandler;
 		}
 
 		/// <summary>
@@ -682,9 +635,9 @@ namespace TP2
 			GetSerializationData(info, context);
 			// Subscribing after setup keeps the handler from firing while tables are being built;
 			// SchemaChanged only refreshes cached fields on removal.
-			CollectionChangeEventHandler value = SchemaChanged;
-			base.Tables.CollectionChanged += value;
-			base.Relations.CollectionChanged += value;
+			CollectionChangeEventHandler schemaChangedHandler = SchemaChanged;
+			base.Tables.CollectionChanged += schemaChangedHandler;
+			base.Relations.CollectionChanged += schemaChangedHandler;
 		}
 
 		/// <summary>
@@ -695,8 +648,7 @@ namespace TP2
 		{
 			DataSet9 dataSet = (DataSet9)base.Clone();
 			dataSet.InitVars();
-			DataSet result = dataSet;
-			return result;
+			return dataSet;
 		}
 
 		/// <summary>
@@ -705,14 +657,12 @@ namespace TP2
 		/// </summary>
 		protected override bool ShouldSerializeTables()
 		{
-			bool result = false;
-			return result;
+			return false;
 		}
 
 		protected override bool ShouldSerializeRelations()
 		{
-			bool result = false;
-			return result;
+			return false;
 		}
 
 		/// <summary>
@@ -745,14 +695,10 @@ namespace TP2
 		/// </summary>
 		protected override XmlSchema GetSchemaSerializable()
 		{
-			checked
-			{
-				MemoryStream memoryStream = new MemoryStream();
-				WriteXmlSchema(new XmlTextWriter(memoryStream, null));
-				memoryStream.Position = 0L;
-				XmlSchema result = XmlSchema.Read(new XmlTextReader(memoryStream), null);
-				return result;
-			}
+			MemoryStream memoryStream = new MemoryStream();
+			WriteXmlSchema(new XmlTextWriter(memoryStream, null));
+			memoryStream.Position = 0L;
+			return XmlSchema.Read(new XmlTextReader(memoryStream), null);
 		}
 
 		/// <summary>
@@ -784,8 +730,7 @@ namespace TP2
 
 		private bool ShouldSerializeCalcul_surface_caisses_ordinaires()
 		{
-			bool result = false;
-			return result;
+			return false;
 		}
 
 		/// <summary>
