@@ -44,7 +44,7 @@ namespace TP2
                 schemaDataSet.ReadXmlSchema(new XmlTextReader(new StringReader(schemaText)) { XmlResolver = null });
                 // The table is only added if the stored schema contains it under this exact name.
                 // Otherwise the typed field stays null after InitVars.
-                if (((schemaDataSet.Tables["Calcul temps lot ordinaire"]) != null))
+                if (schemaDataSet.Tables["Calcul temps lot ordinaire"] != null)
                 {
                     // The plain table is wrapped in the typed subclass so that its rows are
                     // created as Calcul_temps_lot_ordinaireRow. Only the table's settings are
@@ -99,14 +99,12 @@ namespace TP2
         /// </summary>
         protected override bool ShouldSerializeTables()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         protected override bool ShouldSerializeRelations()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         /// <summary>
@@ -118,7 +116,7 @@ namespace TP2
             Reset();
             var readDataSet = new DataSet();
             readDataSet.ReadXml(reader);
-            if (((readDataSet.Tables["Calcul temps lot ordinaire"]) != null))
+            if (readDataSet.Tables["Calcul temps lot ordinaire"] != null)
             {
                 Tables.Add(new Calcul_temps_lot_ordinaireDataTable(readDataSet.Tables["Calcul temps lot ordinaire"]));
             }
@@ -134,15 +132,13 @@ namespace TP2
 
         protected override XmlSchema GetSchemaSerializable()
         {
-            XmlSchema schema;
             MemoryStream stream = new MemoryStream();
             // The schema is written to memory, the stream is rewound to 0, and it is parsed back.
             // Without the rewind, XmlSchema.Read would start at the end of the stream and find no
             // schema.
             WriteXmlSchema(new XmlTextWriter(stream, null));
             stream.Position = 0L;
-            schema = XmlSchema.Read(new XmlTextReader(stream), null);
-            return schema;
+            return XmlSchema.Read(new XmlTextReader(stream), null);
         }
 
         /// <summary>
@@ -174,8 +170,7 @@ namespace TP2
 
         private bool ShouldSerializeCalcul_temps_lot_ordinaire()
         {
-            bool result = false;
-            return result;
+            return false;
         }
 
         /// <summary>
@@ -318,8 +313,7 @@ namespace TP2
             {
                 get
                 {
-                    int count = Rows.Count;
-                    return count;
+                    return Rows.Count;
                 }
             }
 
@@ -347,21 +341,18 @@ namespace TP2
 
             public Calcul_temps_lot_ordinaireRow AddCalcul_temps_lot_ordinaireRow(int Numéro_de_lot, double SommeDeTemps_total)
             {
-                Calcul_temps_lot_ordinaireRow result;
                 Calcul_temps_lot_ordinaireRow row = (Calcul_temps_lot_ordinaireRow)this.NewRow();
                 // The values must match the column order set in InitClass: lot number first, then
                 // total time. For example, (12, 3.5) gives "Numéro de lot" = 12 and "SommeDeTemps
                 // total" = 3.5.
                 row.ItemArray = new object[] { Numéro_de_lot, SommeDeTemps_total };
                 Rows.Add(row);
-                result = row;
-                return result;
+                return row;
             }
 
             public System.Collections.IEnumerator GetEnumerator()
             {
-                System.Collections.IEnumerator enumerator = Rows.GetEnumerator();
-                return enumerator;
+                return Rows.GetEnumerator();
             }
 
             public override DataTable Clone()
@@ -379,8 +370,7 @@ namespace TP2
             /// </summary>
             protected override DataTable CreateInstance()
             {
-                DataTable instance = new Calcul_temps_lot_ordinaireDataTable();
-                return instance;
+                return new Calcul_temps_lot_ordinaireDataTable();
             }
 
             internal void InitVars()
@@ -403,22 +393,19 @@ namespace TP2
 
             public Calcul_temps_lot_ordinaireRow NewCalcul_temps_lot_ordinaireRow()
             {
-                Calcul_temps_lot_ordinaireRow row = (Calcul_temps_lot_ordinaireRow)NewRow();
-                return row;
+                return (Calcul_temps_lot_ordinaireRow)NewRow();
             }
 
             protected override DataRow NewRowFromBuilder(DataRowBuilder builder)
             {
                 // Every row in this table is created here, which is what makes the typed casts
                 // elsewhere hold.
-                DataRow row = new Calcul_temps_lot_ordinaireRow(builder);
-                return row;
+                return new Calcul_temps_lot_ordinaireRow(builder);
             }
 
             protected override System.Type GetRowType()
             {
-                System.Type rowType = typeof(Calcul_temps_lot_ordinaireRow);
-                return rowType;
+                return typeof(Calcul_temps_lot_ordinaireRow);
             }
 
             protected override void OnRowChanged(DataRowChangeEventArgs e)
@@ -488,8 +475,7 @@ namespace TP2
                         // A DBNull value makes the conversion throw InvalidCastException, which is
                         // rethrown as StrongTypingException. Callers should check
                         // IsNuméro_de_lotNull first.
-                        int value = Conversions.ToInteger(this[tableCalcul_temps_lot_ordinaire.Numéro_de_lotColumn]);
-                        return value;
+                        return Conversions.ToInteger(this[tableCalcul_temps_lot_ordinaire.Numéro_de_lotColumn]);
                     }
                     catch (InvalidCastException ex)
                     {
@@ -510,8 +496,7 @@ namespace TP2
                     {
                         // The same DBNull rule applies here; check IsSommeDeTemps_totalNull before
                         // reading.
-                        double value = Conversions.ToDouble(this[tableCalcul_temps_lot_ordinaire.SommeDeTemps_totalColumn]);
-                        return value;
+                        return Conversions.ToDouble(this[tableCalcul_temps_lot_ordinaire.SommeDeTemps_totalColumn]);
                     }
                     catch (InvalidCastException ex)
                     {
@@ -526,8 +511,7 @@ namespace TP2
 
             public bool IsNuméro_de_lotNull()
             {
-                bool isNull = this.IsNull(tableCalcul_temps_lot_ordinaire.Numéro_de_lotColumn);
-                return isNull;
+                return this.IsNull(tableCalcul_temps_lot_ordinaire.Numéro_de_lotColumn);
             }
 
             public void SetNuméro_de_lotNull()
@@ -539,8 +523,7 @@ namespace TP2
 
             public bool IsSommeDeTemps_totalNull()
             {
-                bool isNull = this.IsNull(tableCalcul_temps_lot_ordinaire.SommeDeTemps_totalColumn);
-                return isNull;
+                return this.IsNull(tableCalcul_temps_lot_ordinaire.SommeDeTemps_totalColumn);
             }
 
             public void SetSommeDeTemps_totalNull()
