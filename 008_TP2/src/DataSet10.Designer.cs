@@ -224,9 +224,9 @@ namespace TP2
 
 			public override DataTable Clone()
 			{
-				Calcul_surfaces_caisses_à_porteDataTable obj = (Calcul_surfaces_caisses_à_porteDataTable)base.Clone();
-				obj.InitVars();
-				return obj;
+				Calcul_surfaces_caisses_à_porteDataTable cln = (Calcul_surfaces_caisses_à_porteDataTable)base.Clone();
+				cln.InitVars();
+				return cln;
 			}
 
 			protected override DataTable CreateInstance()
@@ -720,11 +720,11 @@ namespace TP2
 
 		protected DataSet10(SerializationInfo info, StreamingContext context)
 		{
-			string value = (string)info.GetValue("XmlSchema", typeof(string));
-			if (value != null)
+			string schema = (string)info.GetValue("XmlSchema", typeof(string));
+			if (schema != null)
 			{
 				DataSet dataSet = new DataSet();
-				dataSet.ReadXmlSchema(new XmlTextReader(new StringReader(value)) { XmlResolver = null });
+				dataSet.ReadXmlSchema(new XmlTextReader(new StringReader(schema)) { XmlResolver = null });
 				if (dataSet.Tables["Calcul surfaces caisses à porte"] != null)
 				{
 					base.Tables.Add(new Calcul_surfaces_caisses_à_porteDataTable(dataSet.Tables["Calcul surfaces caisses à porte"]));
@@ -750,9 +750,9 @@ namespace TP2
 
 		public override DataSet Clone()
 		{
-			DataSet10 obj = (DataSet10)base.Clone();
-			obj.InitVars();
-			return obj;
+			DataSet10 cln = (DataSet10)base.Clone();
+			cln.InitVars();
+			return cln;
 		}
 
 		protected override bool ShouldSerializeTables()
