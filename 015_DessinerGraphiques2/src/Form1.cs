@@ -1333,14 +1333,14 @@ namespace DessinerGraphiques2
 		{
 
 			//Lancer Excel
-			Excel.Application Excel_;
+			Excel.Application excel;
 			// This second creation replaces the instance from the first line, and that first
 			// instance is never used.
-			Excel_ = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
-			Excel_.Visible = true;
+			excel = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
+			excel.Visible = true;
 
 			//Créer le fichier
-			Excel.Workbook fichier = Excel_.Workbooks.Add(Missing.Value);
+			Excel.Workbook fichier = excel.Workbooks.Add(Missing.Value);
 
 			//Créer le sheet xls
 			Excel.Worksheet FeuilleActive = (Excel.Worksheet)fichier.ActiveSheet;
@@ -1399,7 +1399,7 @@ namespace DessinerGraphiques2
 			if (!CheckExcelOuvert.Checked)
 			{
                 fichier.Close(false);
-				Excel_.Quit();
+				excel.Quit();
 			}
 			//Sinon, on le laisse ouvert mais on ferme le work book
 			else
