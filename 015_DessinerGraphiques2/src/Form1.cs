@@ -1334,8 +1334,6 @@ namespace DessinerGraphiques2
 
 			//Lancer Excel
 			Excel.Application excel;
-			// This second creation replaces the instance from the first line, and that first
-			// instance is never used.
 			excel = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
 			excel.Visible = true;
 
@@ -1478,7 +1476,6 @@ namespace DessinerGraphiques2
 		{
 			//Activer Word
 			Microsoft.Office.Interop.Word.Application wrd;
-			// As with Excel, the instance from the previous line is replaced by this one.
 			wrd = (Microsoft.Office.Interop.Word.Application)Interaction.CreateObject("Word.Application", "");
 
 			//Ajouter un nouveau document vide à ouvrir dans Word, qui sera appelé fichier.
