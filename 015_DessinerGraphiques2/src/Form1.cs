@@ -893,7 +893,7 @@ namespace DessinerGraphiques2
 				g.DrawLine(crayonB, -largeurLettres, -((i + 1) * distance), largeurLettres, -((i + 1) * distance));
 
 				//Dessiner les labels du nb de location
-                g.DrawString(Conversion.Str((object)((i + 1) * increment)), police, new SolidBrush(Color.Blue),
+                g.DrawString(Conversion.Str((i + 1) * increment), police, new SolidBrush(Color.Blue),
 					-largeurLettres - 2 * police.Height, (float)(-((i + 1) * distance) - police.Height / 2.0));
 
 				i = i + 1;
@@ -1038,7 +1038,7 @@ namespace DessinerGraphiques2
 		private void InsererTitre(PictureBox PicGraph)
 		{
 			//Insérer le titre du graph.
-			g.DrawString(System.Convert.ToString(TextBoxTitre.Text), new System.Drawing.Font("Helvetica", (float)(16)), new SolidBrush(Color.Black), (float)((PicGraph.Width - 2 * bordureX) / 4.0), (float)(0 - PicGraph.Height + bordureY));
+			g.DrawString(TextBoxTitre.Text, new System.Drawing.Font("Helvetica", 16), new SolidBrush(Color.Black), (float)((PicGraph.Width - 2 * bordureX) / 4.0), 0 - PicGraph.Height + bordureY);
 
 		}
 
@@ -1271,7 +1271,7 @@ namespace DessinerGraphiques2
 			float largeurGraduations, hauteur;
 			// This local font hides the field police of the same name, so the stars use the
 			// 16-point font while the axis labels keep the 8-point one.
-			Font police = new Font("Helvetica", (float)(16));
+			Font police = new Font("Helvetica", 16);
 
             largeurGraduations = Conversions.ToSingle((PicGraph.Width - 2 * bordureX) / 13.0);
 
