@@ -893,7 +893,7 @@ namespace DessinerGraphiques2
 				g.DrawLine(crayonB, -largeurLettres, -((i + 1) * distance), largeurLettres, -((i + 1) * distance));
 
 				//Dessiner les labels du nb de location
-                g.DrawString(Conversion.Str((object)((i + 1) * increment)), police, new SolidBrush(Color.Blue),
+                g.DrawString(Conversion.Str((i + 1) * increment), police, new SolidBrush(Color.Blue),
 					-largeurLettres - 2 * police.Height, (float)(-((i + 1) * distance) - police.Height / 2.0));
 
 				i = i + 1;
@@ -1038,7 +1038,7 @@ namespace DessinerGraphiques2
 		private void InsererTitre(PictureBox PicGraph)
 		{
 			//Insérer le titre du graph.
-			g.DrawString(System.Convert.ToString(TextBoxTitre.Text), new System.Drawing.Font("Helvetica", (float)(16)), new SolidBrush(Color.Black), (float)((PicGraph.Width - 2 * bordureX) / 4.0), (float)(0 - PicGraph.Height + bordureY));
+			g.DrawString(TextBoxTitre.Text, new System.Drawing.Font("Helvetica", 16), new SolidBrush(Color.Black), (float)((PicGraph.Width - 2 * bordureX) / 4.0), 0 - PicGraph.Height + bordureY);
 
 		}
 
@@ -1271,7 +1271,7 @@ namespace DessinerGraphiques2
 			float largeurGraduations, hauteur;
 			// This local font hides the field police of the same name, so the stars use the
 			// 16-point font while the axis labels keep the 8-point one.
-			Font police = new Font("Helvetica", (float)(16));
+			Font police = new Font("Helvetica", 16);
 
             largeurGraduations = Conversions.ToSingle((PicGraph.Width - 2 * bordureX) / 13.0);
 
@@ -1333,14 +1333,12 @@ namespace DessinerGraphiques2
 		{
 
 			//Lancer Excel
-			Excel.Application Excel_;
-			// This second creation replaces the instance from the first line, and that first
-			// instance is never used.
-			Excel_ = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
-			Excel_.Visible = true;
+			Excel.Application excel;
+			excel = (Excel.Application)Interaction.CreateObject("Excel.Application", "");
+			excel.Visible = true;
 
 			//Créer le fichier
-			Excel.Workbook fichier = Excel_.Workbooks.Add(Missing.Value);
+			Excel.Workbook fichier = excel.Workbooks.Add(Missing.Value);
 
 			//Créer le sheet xls
 			Excel.Worksheet FeuilleActive = (Excel.Worksheet)fichier.ActiveSheet;
@@ -1399,7 +1397,7 @@ namespace DessinerGraphiques2
 			if (!CheckExcelOuvert.Checked)
 			{
                 fichier.Close(false);
-				Excel_.Quit();
+				excel.Quit();
 			}
 			//Sinon, on le laisse ouvert mais on ferme le work book
 			else
@@ -1478,7 +1476,6 @@ namespace DessinerGraphiques2
 		{
 			//Activer Word
 			Microsoft.Office.Interop.Word.Application wrd;
-			// As with Excel, the instance from the previous line is replaced by this one.
 			wrd = (Microsoft.Office.Interop.Word.Application)Interaction.CreateObject("Word.Application", "");
 
 			//Ajouter un nouveau document vide à ouvrir dans Word, qui sera appelé fichier.
